@@ -1,0 +1,4 @@
+Partial Class FrmRlyStatus1
+    Inherits System.Windows.Forms.Form
+
+End Class
