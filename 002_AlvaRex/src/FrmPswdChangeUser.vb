@@ -59,9 +59,18 @@ Public Class FrmPswdChangeUser
             pswd_buffer(i) = Asc(myString)
         Next
 
-        WriteToRegistry(Microsoft.Win32.RegistryHive.CurrentUser, "SOFTWARE\Microsoft\.NETFramework\Security", "version", pswd_buffer)
+        WriteToRegistry(Microsoft.Win32.RegistryHive.CurrentUser, "SOFTWARE\Microsoft\.NETFramework\Security", Password_value_name, pswd_buffer)
 
     End Sub
+
+    ''' <summary>
+    ''' The registry value that holds this window's password.
+    ''' </summary>
+    Protected Overridable ReadOnly Property Password_value_name() As String
+        Get
+            Return "version"
+        End Get
+    End Property
 
     Private Sub FrmPswdChangeUser_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
