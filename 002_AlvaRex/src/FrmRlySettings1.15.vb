@@ -368,7 +368,7 @@ Partial Public Class FrmRlySettings1
         ctrIp3BlkI2High.Visible = False
     End Sub
 
-    Private Sub ctrIp4Func_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub ctrIp4Func_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles ctrIp4Func.SelectedIndexChanged
         ' Same layout rules as input 1, using the input 4 controls and GroupBox58.
         Select Case ctrIp4Func.SelectedIndex
             Case 1, 2 'Recloser Start, Recloser Start/Block

@@ -185,11 +185,7 @@ Partial Public Class FrmRlySettings1
 #End Region
 
 #Region "Operate Matrix 5"
-    ''' <summary>
-    ''' This has no Handles clause, unlike the matching Op4 handler, so it runs only when attached
-    ''' with AddHandler or called directly. The same holds for the other Op5 handlers below.
-    ''' </summary>
-    Private Sub ctrOp5Func_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ctrOp5Func_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ctrOp5Func.SelectedIndexChanged
         Select Case ctrOp5Func.SelectedIndex
             Case 0 'Unused
                 ctrop5_Invisible_all()
@@ -311,17 +307,13 @@ Partial Public Class FrmRlySettings1
         ctrOp5I2Low.Text = "tI2>"
         ctrOp5I2High.Text = "tI2>>"
     End Sub
-    ''' <summary>
-    ''' No Handles clause here either, so focus selection only happens if this is attached
-    ''' elsewhere.
-    ''' </summary>
-    Private Sub ctrOp5CBFP_Dly_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub ctrOp5CBFP_Dly_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles ctrOp5CBFP_Dly.GotFocus
         ctrOp5CBFP_Dly.Select(0, 4)
     End Sub
-    Private Sub ctrOp5CBFP_Dly_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub ctrOp5CBFP_Dly_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles ctrOp5CBFP_Dly.KeyPress
         key_pressed = 1
     End Sub
-    Private Sub ctrOp5CBFP_Dly_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ctrOp5CBFP_Dly_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ctrOp5CBFP_Dly.ValueChanged
         VarStep(ah, ctrOp5CBFP_Dly.Value, ctrOp5CBFP_Dly.Increment)
         ctrOp5CBFP_Dly.DecimalPlaces = DecimalPoint(ctrOp5CBFP_Dly.Value)
         ah = ctrOp5CBFP_Dly.Value

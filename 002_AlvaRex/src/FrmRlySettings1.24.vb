@@ -246,7 +246,7 @@ Partial Public Class FrmRlySettings1
     ''' <summary>
     ''' Same rule as LED 5: only Enabled changes, never Checked.
     ''' </summary>
-    Private Sub ctrLED8Yes_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ctrLED8Yes_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ctrLED8Yes.CheckedChanged
         If (ctrLED8Yes.Checked = True) Then
             ctrLED8_ILow.Enabled = True
             ctrLED8_tILow.Enabled = True
@@ -308,7 +308,7 @@ Partial Public Class FrmRlySettings1
     ''' Nothing is written unless the user confirms with OK. Auto-update is stopped before the port
     ''' is opened. The port is closed here only when OpenSerialPort returned True.
     ''' </summary>
-    Private Sub btnWriteLED58Set_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnWriteLED58Set_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnWriteLED58Set.Click
         If Confirm_write_setting("LED Settings") = MsgBoxResult.Ok Then
             StopAutoUpdate()
             If OpenSerialPort() = True Then

@@ -47,6 +47,7 @@ Public Class Frm_comm_setting
         ctrBaudRate.Items.Clear()
         ctrParity.Items.Clear()
         ctrStopBit.Items.Clear()
+        ctrCommPort.Items.Clear()
 
         Me.ctrBaudRate.Items.Add("2400")
         Me.ctrBaudRate.Items.Add("4800")
@@ -71,6 +72,8 @@ Public Class Frm_comm_setting
         Me.ctrBaudRate.SelectedIndex = BaudRate
         Me.ctrParity.SelectedIndex = Parity
         Me.ctrStopBit.SelectedIndex = StopBit
+        ctrCommPort.Items.AddRange(System.IO.Ports.SerialPort.GetPortNames())
+        ctrCommPort.SelectedItem = CommPort
 
         'close port if it is open
         SerialPort1.Close()

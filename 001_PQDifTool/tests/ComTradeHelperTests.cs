@@ -1,0 +1,87 @@
+using System;
+using System.Drawing;
+using System.IO;
+using System.Linq;
+using Xunit;
+
+// The form tests open windows; one thread at a time keeps Mono's WinForms driver happy.
+[assembly: CollectionBehavior(DisableTestParallelization = true)]
+
+namespace PQDifTool.Tests
+{
+    public class ComTradeHelperTests : IDisposable
+    {
+        // Two analog channels (IA without primary/secondary, VA with 1000/1) and one digital channel.
+        const string Cfg = "Bay 1,Relay 2,1999\n3,2A,1D\n"
+            + "1,IA,A,,A,0.5,0,0,-999,999\n2,VA,A,,V,0.01,0,0,-999,999,1000,1,P\n1,TRIP,,,0\n"
+            + "50\n1\n1000,3\n01/02/2024,00:00:00.000000\n01/02/2024,00:00:00.001000\nASCII\n";
+        const string Dat = "1,0,6,100,0\n2,1000,-6,200,1\n3,2000,20,300,1\n";
+
+        readonly string dir = Path.Combine(Path.GetTempPath(), Path.GetRandomFileName());
+
+        public ComTradeHelperTests() { Directory.CreateDirectory(dir); }
+
+        public void Dispose() { Directory.Delete(dir, true); }
+
+        ComTradeHelper Load(string cfg, string dat = Dat)
+        {
+            File.WriteAllText(Path.Combine(dir, "rec.cfg"), cfg);
+            File.WriteAllText(Path.Combine(dir, "rec.dat"), dat);
+            var helper = new ComTradeHelper(Path.Combine(dir, "rec.cfg"));
+            helper.LoadCfgFile();
+            helper.LoadDataFile();
+            return helper;
+        }
+
+        [Fact]
+        public void LoadGivesStationChannelsAndScaledRows()
+        {
+            var h = Load(Cfg);
+
+            Assert.Equal("Bay 1", h.StationName);
+            Assert.Equal(new[] { "IA", "VA" }, h.AnalogChannels.Select(a => a.Ch_id));
+            Assert.Equal(Color.FromArgb(31, 73, 125), h.AnalogChannels[0].MyColor);
+            Assert.Equal(Color.FromArgb(128, 100, 162), h.AnalogChannels[1].MyColor);
+            Assert.Equal("TRIP", h.DigitalChannels.Single().Ch_id);
+            Assert.Equal(Color.FromArgb(247, 150, 70), h.DigitalChannels[0].MyColor);
+
+            Assert.Equal(3, h.MyDataTable.Rows.Count);
+            var row = h.MyDataTable.Rows[1];
+            Assert.Equal(2L, row[ComTradeHelper.COL_REC_NO]);
+            Assert.Equal(new DateTime(2024, 2, 1, 0, 0, 0, 1), row[ComTradeHelper.COL_DATETIME]);
+            Assert.Equal(-3m, row["IA"]);
+            Assert.Equal(2000m, row["VA"]);
+            Assert.Equal(2000 / Math.Sqrt(2), (double)(decimal)row["VA_RMS"], 6);
+            Assert.Equal(1, row["TRIP"]);
+        }
+
+        [Fact]
+        public void RmsCoversOnlyTheRowsInRange()
+        {
+            var h = Load(Cfg);
+            var start = new DateTime(2024, 2, 1);
+
+            h.CalcRMS(start, start.AddMilliseconds(1));
+
+            Assert.Equal(3.0, h.getRMSValue("IA"), 9);
+            Assert.Equal(Math.Sqrt((1000.0 * 1000 + 2000.0 * 2000) / 2), h.getRMSValue("VA"), 6);
+        }
+
+        [Fact]
+        public void UnknownChannelRmsIsZero()
+        {
+            var h = Load(Cfg);
+            h.CalcRMS(DateTime.MinValue, DateTime.MaxValue);
+
+            Assert.Equal(0.0, h.getRMSValue("IB"));
+        }
+
+        [Theory]
+        [InlineData("Bay 1\n3,2A,1D\n")]
+        [InlineData("Bay 1,Relay 2,1999\n3,2A\n")]
+        public void CfgHeaderWithMissingFieldsThrows(string cfg)
+        {
+            Assert.Throws<Exception>(() => Load(cfg));
+        }
+    }
+}
