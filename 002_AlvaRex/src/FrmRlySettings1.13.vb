@@ -19,6 +19,7 @@ Partial Public Class FrmRlySettings1
 
         ' Runs first, so the large settings panels start hidden before any other setup.
         HideBigPanelSettings()
+        Show_spin_numbers(Me)
 
         ' prepare_default is called before Set_default; keep that order when adding defaults.
         Default_Module.prepare_default()

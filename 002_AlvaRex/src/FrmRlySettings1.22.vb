@@ -618,7 +618,7 @@ ReadError:
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnWriteLEDSet.Click
         Dim m As Integer
-        If Confirm_write_setting("LED Settings") = MsgBoxResult.Ok Then
+        If Confirm_write_setting("LED") = MsgBoxResult.Ok Then
             StopAutoUpdate()
             If OpenSerialPort() = True Then
                 ' Buttons stay disabled for the whole write so another write cannot start on the

@@ -309,7 +309,7 @@ Partial Public Class FrmRlySettings1
     ''' is opened. The port is closed here only when OpenSerialPort returned True.
     ''' </summary>
     Private Sub btnWriteLED58Set_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnWriteLED58Set.Click
-        If Confirm_write_setting("LED Settings") = MsgBoxResult.Ok Then
+        If Confirm_write_setting("LED") = MsgBoxResult.Ok Then
             StopAutoUpdate()
             If OpenSerialPort() = True Then
                 Disble_buttons()

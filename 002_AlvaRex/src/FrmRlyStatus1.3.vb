@@ -76,7 +76,7 @@ Partial Public Class FrmRlyStatus1
         Next
         lbl_ActiveGrp.AutoSize = False
         lbl_ActiveGrp.Size = New Size(20, 22)
-        ctrAutoUpdateInterval.TextAlign = HorizontalAlignment.Left
+        Show_spin_numbers(Me)
     End Sub
 
     ''' <summary>

@@ -68,6 +68,7 @@ Public Class Frm_comm_setting
         ' position beyond the list and Value throws for an address outside 1-255.
         Read_Comm_setting()
 
+        Show_spin_numbers(Me)
         ctrRelayAddress.Value = RelayAddress
         Me.ctrBaudRate.SelectedIndex = BaudRate
         Me.ctrParity.SelectedIndex = Parity

@@ -501,6 +501,18 @@ Partial Module Global_Module
     End Sub
 
     ''' <summary>
+    ''' Under Mono a right-aligned NumericUpDown draws its number under its spin buttons, out of
+    ''' sight: there every spin box in the control gets its number on the left.
+    ''' </summary>
+    Public Sub Show_spin_numbers(ByVal parent As Control)
+        If Type.GetType("Mono.Runtime") Is Nothing Then Exit Sub
+        For Each c As Control In parent.Controls
+            If TypeOf c Is NumericUpDown Then CType(c, NumericUpDown).TextAlign = HorizontalAlignment.Left
+            Show_spin_numbers(c)
+        Next
+    End Sub
+
+    ''' <summary>
     ''' Unticks Auto Update on the status window and stops its timer, so the caller has the port to
     ''' itself.
     ''' </summary>

@@ -598,7 +598,7 @@ Partial Class FrmRlySettings1
         Me.btnWriteProGrp2Set.Name = "btnWriteProGrp2Set"
         Me.btnWriteProGrp2Set.Size = New System.Drawing.Size(209, 26)
         Me.btnWriteProGrp2Set.TabIndex = 24
-        Me.btnWriteProGrp2Set.Text = "Write Protection Group 2 pg2 Settings"
+        Me.btnWriteProGrp2Set.Text = "Write Protection Group 2 pg1 Settings"
         Me.btnWriteProGrp2Set.UseVisualStyleBackColor = True
         '
         'GroupBox34
