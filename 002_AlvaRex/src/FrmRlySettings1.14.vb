@@ -187,85 +187,9 @@ Partial Public Class FrmRlySettings1
         Idmd_old = ctrIdmdThreshold.Value
     End Sub
 
-    ''' <summary>
-    ''' Three step bands: 0.01 up to 1, 0.1 from 1 to 20, and 1 above 20. Spin presses leaving
-    ''' exactly 1 or 20 are forced across the boundary: from 1 to 0.99 or 1.1, and from 20 to 19.9
-    ''' or 21. Typed values skip the snap.
-    ''' </summary>
     Private Sub VarStep(ByVal old_value As Single, ByRef new_value As Single, ByRef step_size As Single)
-
-        Dim increasing As Integer
-
-        If new_value > old_value Then
-            increasing = 1
-        Else
-            increasing = 0
-        End If
-
-        ' Without the snap, leaving a boundary with the step set on arrival would land off the
-        ' grid. For example, leaving 1.0 upward with a step of 0.01 would give 1.01. The snap
-        ' targets map to themselves, so the write-back re-entry leaves them unchanged.
-        If key_pressed = 0 Then
-            If old_value = 1.0 Then
-                If new_value < 1.0 Then
-                    new_value = 0.99
-                Else
-                    new_value = 1.1
-                End If
-            ElseIf old_value = 20 Then
-                If new_value < 20 Then
-                    new_value = 19.9
-                Else
-                    new_value = 21
-                End If
-            End If
-        Else
-            key_pressed = 0
-        End If
-
-        ' At exactly 20 or exactly 1, the step depends on the direction of arrival. Arriving
-        ' upward sets the larger step for the next press up, and arriving downward sets the
-        ' smaller step for the next press down.
-        If new_value > 20.0 Then
-            step_size = 1
-        ElseIf new_value = 20.0 Then
-            If increasing = 1 Then
-                step_size = 1
-            Else
-                step_size = 0.1
-            End If
-        ElseIf new_value > 1.0 Then
-            step_size = 0.1
-        ElseIf new_value = 1.0 Then
-            If increasing = 1 Then
-                step_size = 0.1
-            Else
-                step_size = 0.01
-            End If
-        Else
-            step_size = 0.01
-        End If
-
+        Global_Module.VarStep(old_value, new_value, step_size, key_pressed)
     End Sub
-
-    ''' <summary>
-    ''' Decimal places for the VarStep fields: 2 below 1, 1 from 1 up to 20, 0 from 20 upward.
-    ''' </summary>
-    Function DecimalPoint(ByVal value As Single) As Integer
-        Dim dp As Integer
-
-        If value < 1 Then
-            dp = 2
-        ElseIf value < 20 Then
-            dp = 1
-        ElseIf value < 1000 Then
-            dp = 0
-        End If
-
-        ' Values of 1000 or more match no branch and return 0, because dp starts at 0.
-        Return dp
-
-    End Function
 
     Private Sub ctrtIdmdDly_GotFocus(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ctrtIdmdDly.GotFocus
         ctrtIdmdDly.Select(0, 4)
