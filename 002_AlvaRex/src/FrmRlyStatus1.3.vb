@@ -761,68 +761,48 @@ quit:
 #Region "Commands"
 
     ''' <summary>
-    ''' DefaultButton2 makes Cancel the default button, so pressing Enter sends nothing.
+    ''' Each command asks first (Cancel is the default button, so Enter sends nothing); a confirmed
+    ''' command is set as its request and carried by an update started at once, which sends it and
+    ''' then reads the relay, so the effect shows. bypass_auto_update keeps Auto Update from reading
+    ''' while the question is open.
     ''' </summary>
-    Private Function Confirm_command(ByVal Text As String, ByVal Title As String) As MsgBoxResult
-        Return MsgBox(Text, MsgBoxStyle.OkCancel Or MsgBoxStyle.Question Or MsgBoxStyle.DefaultButton2, Title)
-    End Function
-
-    ''' <summary>
-    ''' Each command handler asks first; a confirmed command is set as its request and carried by
-    ''' an update started at once, which sends it and then reads the relay, so the effect shows.
-    ''' bypass_auto_update keeps Auto Update from reading while the question is open.
-    ''' </summary>
-    Private Sub btnRstMaxAvg_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnRstMaxAvg.Click
+    Private Sub Ask_and_request(ByVal Text As String, ByVal Title As String, ByRef request As UInt32, ByVal value As UInt32)
         bypass_auto_update = 1
-        If Confirm_command("Reset maximum and average currents?", "Confirm Reset") = MsgBoxResult.Ok Then
-            ResetMaxAvgRq = 1
+        If MsgBox(Text, MsgBoxStyle.OkCancel Or MsgBoxStyle.Question Or MsgBoxStyle.DefaultButton2, Title) = MsgBoxResult.Ok Then
+            request = value
             Update_Status()
         End If
         bypass_auto_update = 0
     End Sub
 
+    Private Sub btnRstMaxAvg_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnRstMaxAvg.Click
+        Ask_and_request("Reset maximum and average currents?", "Confirm Reset", ResetMaxAvgRq, 1)
+    End Sub
+
     Private Sub bthRstThml_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles bthRstThml.Click
-        bypass_auto_update = 1
-        If Confirm_command("Reset thermal capacity used to 0%?", "Confirm Reset") = MsgBoxResult.Ok Then
-            ResetThmlRq = 1
-            Update_Status()
-        End If
-        bypass_auto_update = 0
+        Ask_and_request("Reset thermal capacity used to 0%?", "Confirm Reset", ResetThmlRq, 1)
     End Sub
 
     Private Sub btnDeleteSelectedRCRD_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnDeleteSelectedRCRD.Click
         Dim i As Integer = ListBox1.SelectedIndex
         If i < 0 Or i >= RCRD_count Then Exit Sub
-        bypass_auto_update = 1
-        If Confirm_command("Clear the selected record from the relay?" & vbCrLf & ListBox1.Items(i), "Confirm Clear") = MsgBoxResult.Ok Then
-            ClearSelectedRq = CUInt(i) + 1UI
-            Update_Status()
-        End If
-        bypass_auto_update = 0
+        Ask_and_request("Clear the selected record from the relay?" & vbCrLf & ListBox1.Items(i), "Confirm Clear", ClearSelectedRq, CUInt(i) + 1UI)
     End Sub
 
     Private Sub btnDeleteAllRCRD_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnDeleteAllRCRD.Click
-        bypass_auto_update = 1
-        If Confirm_command("Clear all records from the relay?", "Confirm Clear") = MsgBoxResult.Ok Then
-            DeleteAllRcrdRq = 1
-            Update_Status()
-        End If
-        bypass_auto_update = 0
+        Ask_and_request("Clear all records from the relay?", "Confirm Clear", DeleteAllRcrdRq, 1)
     End Sub
 
     ''' <summary>
     ''' A user-level login (access_level 1) may trip only when remote trip is allowed.
     ''' </summary>
     Private Sub ControlTripToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ControlTripToolStripMenuItem.Click
-        bypass_auto_update = 1
         If access_level = 1 And allow_remote_trip = False Then
             Show_Status1("Remote Trip is not allowed for this login", 1)
             MsgBox("Remote Trip is not allowed for this login.", MsgBoxStyle.Exclamation, "Remote Trip")
-        ElseIf Confirm_command("Trip the circuit breaker by Remote Trip?", "Confirm Remote Trip") = MsgBoxResult.Ok Then
-            ControlTripRq = 1
-            Update_Status()
+        Else
+            Ask_and_request("Trip the circuit breaker by Remote Trip?", "Confirm Remote Trip", ControlTripRq, 1)
         End If
-        bypass_auto_update = 0
     End Sub
 
 #End Region

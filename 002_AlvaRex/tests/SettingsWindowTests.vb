@@ -90,59 +90,6 @@ Public Class SettingsWindowTests
             ToDictionary(Function(f) f.Name, Function(f) CStr(f.GetValue(Nothing)))
     End Function
 
-    ''' <summary>
-    ''' While it lives, a timer on the test's thread hands each modal window that opens (message
-    ''' box or dialog) to the answer, which must close it, and keeps the windows' captions.
-    ''' </summary>
-    Private Class Answering
-        Implements IDisposable
-
-        Public ReadOnly Captions As New List(Of String)
-        Private ReadOnly answer As Action(Of Form)
-        Private failure As Exception
-        Private WithEvents timer As New Timer With {.Interval = 100}
-
-        Public Sub New(ByVal answer As Action(Of Form))
-            Me.answer = answer
-            timer.Start()
-        End Sub
-
-        Private Sub Tick(ByVal sender As Object, ByVal e As EventArgs) Handles timer.Tick
-            For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
-                If Not f.Modal OrElse Not f.Visible Then Continue For
-                Captions.Add(f.Text)
-                Try
-                    answer(f)
-                Catch ex As Exception
-                    failure = ex
-                    f.Close()
-                End Try
-                Exit For
-            Next
-        End Sub
-
-        Public Sub Dispose() Implements IDisposable.Dispose
-            timer.Dispose()
-            If failure IsNot Nothing Then Throw New Exception("answering " & String.Join(", ", Captions), failure)
-        End Sub
-    End Class
-
-    ''' <summary>Clicks the button with this text (the shortcut mark left out) on a window.</summary>
-    Private Shared Sub Click(ByVal parent As Control, ByVal text As String)
-        Dim b As Button = Find(Of Button)(parent, Function(c) c.Text.Replace("&", "") = text)
-        Assert.True(b IsNot Nothing, "no button " & text & " on " & parent.Text)
-        b.PerformClick()
-    End Sub
-
-    Private Shared Function Find(Of T As Control)(ByVal parent As Control, ByVal match As Func(Of T, Boolean)) As T
-        For Each c As Control In parent.Controls
-            If TypeOf c Is T AndAlso match(DirectCast(c, T)) Then Return DirectCast(c, T)
-            Dim inner As T = Find(c, match)
-            If inner IsNot Nothing Then Return inner
-        Next
-        Return Nothing
-    End Function
-
     Private Shared Sub Double_click(ByVal c As Control)
         GetType(Control).GetMethod("OnDoubleClick", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(c, {EventArgs.Empty})
     End Sub
@@ -156,17 +103,6 @@ Public Class SettingsWindowTests
         If p IsNot Nothing Then w.TabControl1.SelectedTab = DirectCast(p, TabPage)
         Application.DoEvents()
         Return c.Visible
-    End Function
-
-    ''' <summary>Lets the window's timers run until the condition holds (False after seconds).</summary>
-    Private Shared Function Wait_for(ByVal condition As Func(Of Boolean), ByVal seconds As Double) As Boolean
-        Dim watch As Stopwatch = Stopwatch.StartNew()
-        Do Until condition()
-            If watch.Elapsed.TotalSeconds > seconds Then Return False
-            Application.DoEvents()
-            Threading.Thread.Sleep(20)
-        Loop
-        Return True
     End Function
 
     ''' <summary>

@@ -46,17 +46,6 @@ Public Class StatusWindowTests
         Return line
     End Function
 
-    ''' <summary>Lets the window's timers run until the condition holds (False after seconds).</summary>
-    Private Shared Function Wait_for(ByVal condition As Func(Of Boolean), ByVal seconds As Double) As Boolean
-        Dim watch As Stopwatch = Stopwatch.StartNew()
-        Do Until condition()
-            If watch.Elapsed.TotalSeconds > seconds Then Return False
-            Application.DoEvents()
-            Threading.Thread.Sleep(20)
-        Loop
-        Return True
-    End Function
-
     ''' <summary>Sets a real-time current of the stand-in (function 16 to 0x010E + 2*phase).</summary>
     Private Shared Sub Set_current(ByVal phase As Integer, ByVal amps As Double)
         Dim value As UInteger = CUInt(Math.Round(amps * 100))
@@ -65,54 +54,6 @@ Public Class StatusWindowTests
         Assert.True(OpenSerialPort())
         Assert.Equal(1, SendSerialData(frame))
     End Sub
-
-    ''' <summary>
-    ''' While it lives, clicks the button with the given text on every modal window that opens
-    ''' on this thread (the message boxes and dialogs), and keeps their captions.
-    ''' </summary>
-    Private Class Answering
-        Implements IDisposable
-
-        Public ReadOnly Captions As New List(Of String)
-        Private ReadOnly button As String
-        Private ReadOnly timer As New Timer With {.Interval = 100}
-
-        Public Sub New(ByVal button As String)
-            Me.button = button
-            AddHandler timer.Tick, AddressOf Answer
-            timer.Start()
-        End Sub
-
-        Private Sub Answer(ByVal sender As Object, ByVal e As EventArgs)
-            Dim forms As New List(Of Form)
-            For Each f As Form In Application.OpenForms
-                forms.Add(f)
-            Next
-            For Each f As Form In forms
-                If Not f.Modal OrElse Not f.Visible Then Continue For
-                Dim b As Button = Find_button(f)
-                If b IsNot Nothing Then
-                    Captions.Add(f.Text)
-                    b.PerformClick()
-                    Exit For
-                End If
-            Next
-        End Sub
-
-        Private Function Find_button(ByVal parent As Control) As Button
-            For Each c As Control In parent.Controls
-                If TypeOf c Is Button AndAlso c.Text = button Then Return DirectCast(c, Button)
-                Dim inner As Button = Find_button(c)
-                If inner IsNot Nothing Then Return inner
-            Next
-            Return Nothing
-        End Function
-
-        Public Sub Dispose() Implements IDisposable.Dispose
-            timer.Stop()
-            timer.Dispose()
-        End Sub
-    End Class
 
     <Fact>
     Public Sub Job1_Update_Now_shows_the_status_and_records_and_a_silent_relay_changes_nothing()
@@ -196,13 +137,13 @@ Public Class StatusWindowTests
         window.BtnUpdateStatus.PerformClick()
         Assert.Equal("30.00", window.lbl_IL1_Max.Text)
 
-        Using answer As New Answering("Cancel")
+        Using answer As New Answering(Sub(f) Click(f, "Cancel"))
             window.bthRstThml.PerformClick()
             Assert.Equal(1, answer.Captions.Count)
         End Using
         Assert.Equal("90", window.lbl_Thermal.Text)
 
-        Using answer As New Answering("OK")
+        Using answer As New Answering(Sub(f) Click(f, "OK"))
             window.btnRstMaxAvg.PerformClick()
             Assert.Equal("10.00", window.lbl_IL1_Max.Text)
 
@@ -234,7 +175,7 @@ Public Class StatusWindowTests
         Open_window(New FrmRlyStatus1())
         access_level = 1
         allow_remote_trip = False
-        Using answer As New Answering("OK")
+        Using answer As New Answering(Sub(f) Click(f, "OK"))
             window.ControlTripToolStripMenuItem.PerformClick()
             Assert.Equal({"Remote Trip"}, answer.Captions.ToArray())
         End Using
@@ -243,7 +184,7 @@ Public Class StatusWindowTests
         Assert.Equal(0, window.ListBox1.Items.Count)
 
         allow_remote_trip = True
-        Using answer As New Answering("OK")
+        Using answer As New Answering(Sub(f) Click(f, "OK"))
             window.ControlTripToolStripMenuItem.PerformClick()
         End Using
         Assert.Equal("On", window.lbl_Rly1.Text)
@@ -268,7 +209,7 @@ Public Class StatusWindowTests
     <Fact>
     Public Sub Job5_Communication_Settings_About_and_Exit_and_closing_releases_the_port()
         Dim line As RelayLine = Open_window(New FrmRlyStatus1())
-        Using answer As New Answering("Cancel")
+        Using answer As New Answering(Sub(f) Click(f, "Cancel"))
             window.CommunicationSettingToolStripMenuItem.PerformClick()
             Assert.Equal({"Communication Settings"}, answer.Captions.ToArray())
         End Using
@@ -277,7 +218,7 @@ Public Class StatusWindowTests
         CommPort = line.PortName
         RelayAddress = 1
 
-        Using answer As New Answering("OK")
+        Using answer As New Answering(Sub(f) Click(f, "OK"))
             window.AboutToolStripMenuItem.PerformClick()
             Assert.Equal({"About"}, answer.Captions.ToArray())
         End Using
