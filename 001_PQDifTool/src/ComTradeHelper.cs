@@ -307,11 +307,12 @@ namespace PQDifTool
             var firstDataString = FirstDataDateString + " " + FirstDataTimeString;
             var triggerPointString = TriggerPoinDateString + " " + TriggerPoinTimeString;
             DateTime firstDataTime;
-            // A failed parse is ignored and leaves DateTime.MinValue, so every row timestamp then
-            // counts from year one.
-            DateTime.TryParseExact(firstDataString, myDateFormat, CultureInfo.InvariantCulture, DateTimeStyles.None, out firstDataTime);
+            // A failed parse throws, since every row timestamp counts from the first sample time.
+            if (!DateTime.TryParseExact(firstDataString, myDateFormat, CultureInfo.InvariantCulture, DateTimeStyles.None, out firstDataTime))
+                throw new FormatException("First sample date/time does not match format " + myDateFormat);
             DateTime triggerPointTime = new DateTime();
-            DateTime.TryParseExact(triggerPointString, myDateFormat, CultureInfo.InvariantCulture, DateTimeStyles.None, out triggerPointTime);
+            if (!DateTime.TryParseExact(triggerPointString, myDateFormat, CultureInfo.InvariantCulture, DateTimeStyles.None, out triggerPointTime))
+                throw new FormatException("Trigger date/time does not match format " + myDateFormat);
             TriggerPointDateTime = triggerPointTime;
 
             using (StreamReader reader = new StreamReader(mDataFilepath))
@@ -337,19 +338,19 @@ namespace PQDifTool
                     foreach (var a in AnalogChannels)
                     {
 
-                        if(string.IsNullOrEmpty(a.Primary))
+                        if(string.IsNullOrEmpty(a.Primary) || string.Equals((a.Ps ?? "").Trim(), "P", StringComparison.OrdinalIgnoreCase))
                         {
-                            // Raw integer times the channel factor a; the offset b is not applied.
+                            // Raw integer times the channel factor a, plus the offset b.
                             // Non-integer raw values make Convert.ToInt32 throw.
-                            newrow[a.Ch_id.Trim()] = Convert.ToInt32(parts[arrayIndex], CultureInfo.InvariantCulture) * Convert.ToDecimal(a.a, CultureInfo.InvariantCulture);
+                            newrow[a.Ch_id.Trim()] = Convert.ToInt32(parts[arrayIndex], CultureInfo.InvariantCulture) * Convert.ToDecimal(a.a, CultureInfo.InvariantCulture) + Convert.ToDecimal(a.b, CultureInfo.InvariantCulture);
                             newrow[a.Ch_id.Trim() + "_RMS"] = Convert.ToDecimal(newrow[a.Ch_id.Trim()], CultureInfo.InvariantCulture) / Convert.ToDecimal(Math.Sqrt(2), CultureInfo.InvariantCulture);
                         }
                         else
                         {
-                            // With a primary value the scaled sample is multiplied by primary over
+                            // With a primary value and secondary-unit samples the scaled sample is multiplied by primary over
                             // secondary, for example 100 raw times 0.01 times 1000 over 1 gives
                             // 1000. A missing or zero secondary throws.
-                            newrow[a.Ch_id.Trim()] = Convert.ToInt32(parts[arrayIndex], CultureInfo.InvariantCulture) * Convert.ToDecimal(a.a, CultureInfo.InvariantCulture) * Convert.ToDecimal(a.Primary, CultureInfo.InvariantCulture) / Convert.ToDecimal(a.Secondary, CultureInfo.InvariantCulture);
+                            newrow[a.Ch_id.Trim()] = (Convert.ToInt32(parts[arrayIndex], CultureInfo.InvariantCulture) * Convert.ToDecimal(a.a, CultureInfo.InvariantCulture) + Convert.ToDecimal(a.b, CultureInfo.InvariantCulture)) * Convert.ToDecimal(a.Primary, CultureInfo.InvariantCulture) / Convert.ToDecimal(a.Secondary, CultureInfo.InvariantCulture);
                             newrow[a.Ch_id.Trim() + "_RMS"] = Convert.ToDecimal(newrow[a.Ch_id.Trim()], CultureInfo.InvariantCulture) / Convert.ToDecimal(Math.Sqrt(2), CultureInfo.InvariantCulture);
                         }
                         

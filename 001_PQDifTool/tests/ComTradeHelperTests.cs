@@ -11,7 +11,8 @@ namespace PQDifTool.Tests
 {
     public class ComTradeHelperTests : IDisposable
     {
-        // Two analog channels (IA without primary/secondary, VA with 1000/1) and one digital channel.
+        // Two analog channels (IA without primary/secondary, VA with 1000/1 and values already in
+        // primary units) and one digital channel.
         const string Cfg = "Bay 1,Relay 2,1999\n3,2A,1D\n"
             + "1,IA,A,,A,0.5,0,0,-999,999\n2,VA,A,,V,0.01,0,0,-999,999,1000,1,P\n1,TRIP,,,0\n"
             + "50\n1\n1000,3\n01/02/2024,00:00:00.000000\n01/02/2024,00:00:00.001000\nASCII\n";
@@ -50,8 +51,8 @@ namespace PQDifTool.Tests
             Assert.Equal(2L, row[ComTradeHelper.COL_REC_NO]);
             Assert.Equal(new DateTime(2024, 2, 1, 0, 0, 0, 1), row[ComTradeHelper.COL_DATETIME]);
             Assert.Equal(-3m, row["IA"]);
-            Assert.Equal(2000m, row["VA"]);
-            Assert.Equal(2000 / Math.Sqrt(2), (double)(decimal)row["VA_RMS"], 6);
+            Assert.Equal(2m, row["VA"]);
+            Assert.Equal(2 / Math.Sqrt(2), (double)(decimal)row["VA_RMS"], 6);
             Assert.Equal(1, row["TRIP"]);
         }
 
@@ -64,7 +65,21 @@ namespace PQDifTool.Tests
             h.CalcRMS(start, start.AddMilliseconds(1));
 
             Assert.Equal(3.0, h.getRMSValue("IA"), 9);
-            Assert.Equal(Math.Sqrt((1000.0 * 1000 + 2000.0 * 2000) / 2), h.getRMSValue("VA"), 6);
+            Assert.Equal(Math.Sqrt((1.0 * 1 + 2.0 * 2) / 2), h.getRMSValue("VA"), 6);
+        }
+
+        [Fact]
+        public void SecondaryValuesTakeTheOffsetThenTheRatio()
+        {
+            var h = Load(Cfg.Replace("0.01,0,0,-999,999,1000,1,P", "0.01,1,0,-999,999,1000,1,S"));
+
+            Assert.Equal(3000m, h.MyDataTable.Rows[1]["VA"]);
+        }
+
+        [Fact]
+        public void FirstSampleTimeOutOfFormatThrows()
+        {
+            Assert.Throws<FormatException>(() => Load(Cfg.Replace("01/02/2024,00:00:00.000000", "02/13/2024,00:00:00.000000")));
         }
 
         [Fact]
