@@ -17,13 +17,13 @@ Partial Public Class FrmRlySettings1
     End Sub
 
     Private Sub ctrI2LowTMS_G1_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles ctrI2LowTMS_G1.ValueChanged
-        ' Order matters: VarStep receives t before the last line of this handler overwrites it.
-        ' Assigning t first would pass the control's current Value in both arguments.
-        VarStep(t, ctrI2LowTMS_G1.Value, ctrI2LowTMS_G1.Increment)
+        ' Order matters: VarStep receives I2LowTMS_G1_old before the last line of this handler overwrites it.
+        ' Assigning I2LowTMS_G1_old first would pass the control's current Value in both arguments.
+        VarStep(I2LowTMS_G1_old, ctrI2LowTMS_G1.Value, ctrI2LowTMS_G1.Increment)
         ' DecimalPlaces is worked out after VarStep has run, so it follows any change VarStep
         ' makes to the control's value.
         ctrI2LowTMS_G1.DecimalPlaces = DecimalPoint(ctrI2LowTMS_G1.Value)
-        t = ctrI2LowTMS_G1.Value
+        I2LowTMS_G1_old = ctrI2LowTMS_G1.Value
     End Sub
 
     Private Sub ctrI2LowDly_G1_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles ctrI2LowDly_G1.GotFocus
@@ -37,10 +37,10 @@ Partial Public Class FrmRlySettings1
     End Sub
 
     Private Sub ctrI2LowDly_G1_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles ctrI2LowDly_G1.ValueChanged
-        ' VarStep sees u before it is reassigned below, as with t above.
-        VarStep(u, ctrI2LowDly_G1.Value, ctrI2LowDly_G1.Increment)
+        ' VarStep sees I2LowDly_G1_old before it is reassigned below, as with I2LowTMS_G1_old above.
+        VarStep(I2LowDly_G1_old, ctrI2LowDly_G1.Value, ctrI2LowDly_G1.Increment)
         ctrI2LowDly_G1.DecimalPlaces = DecimalPoint(ctrI2LowDly_G1.Value)
-        u = ctrI2LowDly_G1.Value
+        I2LowDly_G1_old = ctrI2LowDly_G1.Value
     End Sub
 
     Private Sub ctrI2HighThreshold_G1_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles ctrI2HighThreshold_G1.GotFocus
@@ -52,10 +52,10 @@ Partial Public Class FrmRlySettings1
     End Sub
 
     Private Sub ctrI2HighThreshold_G1_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles ctrI2HighThreshold_G1.ValueChanged
-        ' VarStep sees v before it is reassigned below.
-        VarStep(v, ctrI2HighThreshold_G1.Value, ctrI2HighThreshold_G1.Increment)
+        ' VarStep sees I2HighThreshold_G1_old before it is reassigned below.
+        VarStep(I2HighThreshold_G1_old, ctrI2HighThreshold_G1.Value, ctrI2HighThreshold_G1.Increment)
         ctrI2HighThreshold_G1.DecimalPlaces = DecimalPoint(ctrI2HighThreshold_G1.Value)
-        v = ctrI2HighThreshold_G1.Value
+        I2HighThreshold_G1_old = ctrI2HighThreshold_G1.Value
     End Sub
 
     Private Sub ctrI2HighDly_G1_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles ctrI2HighDly_G1.GotFocus
@@ -67,10 +67,10 @@ Partial Public Class FrmRlySettings1
     End Sub
 
     Private Sub ctrI2HighDly_G1_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles ctrI2HighDly_G1.ValueChanged
-        ' VarStep sees w before it is reassigned below.
-        VarStep(w, ctrI2HighDly_G1.Value, ctrI2HighDly_G1.Increment)
+        ' VarStep sees I2HighDly_G1_old before it is reassigned below.
+        VarStep(I2HighDly_G1_old, ctrI2HighDly_G1.Value, ctrI2HighDly_G1.Increment)
         ctrI2HighDly_G1.DecimalPlaces = DecimalPoint(ctrI2HighDly_G1.Value)
-        w = ctrI2HighDly_G1.Value
+        I2HighDly_G1_old = ctrI2HighDly_G1.Value
     End Sub
 
     Private Sub ctrThmlThreshold_G1_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles ctrThmlThreshold_G1.GotFocus
@@ -82,10 +82,10 @@ Partial Public Class FrmRlySettings1
     End Sub
 
     Private Sub ctrThmlThreshold_G1_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles ctrThmlThreshold_G1.ValueChanged
-        ' VarStep sees z before it is reassigned below.
-        VarStep(z, ctrThmlThreshold_G1.Value, ctrThmlThreshold_G1.Increment)
+        ' VarStep sees ThmlThreshold_G1_old before it is reassigned below.
+        VarStep(ThmlThreshold_G1_old, ctrThmlThreshold_G1.Value, ctrThmlThreshold_G1.Increment)
         ctrThmlThreshold_G1.DecimalPlaces = DecimalPoint(ctrThmlThreshold_G1.Value)
-        z = ctrThmlThreshold_G1.Value
+        ThmlThreshold_G1_old = ctrThmlThreshold_G1.Value
     End Sub
 
     Private Sub ctrThml_T_G1_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles ctrThml_T_G1.GotFocus
@@ -116,10 +116,10 @@ Partial Public Class FrmRlySettings1
     End Sub
 
     Private Sub ctrIp1AuxTimer_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles ctrIp1AuxTimer.ValueChanged
-        ' VarStep sees aa before it is reassigned below.
-        VarStep(aa, ctrIp1AuxTimer.Value, ctrIp1AuxTimer.Increment)
+        ' VarStep sees Ip1AuxTimer_old before it is reassigned below.
+        VarStep(Ip1AuxTimer_old, ctrIp1AuxTimer.Value, ctrIp1AuxTimer.Increment)
         ctrIp1AuxTimer.DecimalPlaces = DecimalPoint(ctrIp1AuxTimer.Value)
-        aa = ctrIp1AuxTimer.Value
+        Ip1AuxTimer_old = ctrIp1AuxTimer.Value
     End Sub
 
     Private Sub ctrIp1TCSDly_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles ctrIp1TCSDly.GotFocus
@@ -131,10 +131,10 @@ Partial Public Class FrmRlySettings1
     End Sub
 
     Private Sub ctrIp1TCSDly_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles ctrIp1TCSDly.ValueChanged
-        ' VarStep sees ab before it is reassigned below.
-        VarStep(ab, ctrIp1TCSDly.Value, ctrIp1TCSDly.Increment)
+        ' VarStep sees Ip1TCSDly_old before it is reassigned below.
+        VarStep(Ip1TCSDly_old, ctrIp1TCSDly.Value, ctrIp1TCSDly.Increment)
         ctrIp1TCSDly.DecimalPlaces = DecimalPoint(ctrIp1TCSDly.Value)
-        ab = ctrIp1TCSDly.Value
+        Ip1TCSDly_old = ctrIp1TCSDly.Value
     End Sub
 
     'end input_1 stuff
@@ -148,10 +148,10 @@ Partial Public Class FrmRlySettings1
     End Sub
 
     Private Sub ctrIp2AuxTimer_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles ctrIp2AuxTimer.ValueChanged
-        ' VarStep sees ac before it is reassigned below.
-        VarStep(ac, ctrIp2AuxTimer.Value, ctrIp2AuxTimer.Increment)
+        ' VarStep sees Ip2AuxTimer_old before it is reassigned below.
+        VarStep(Ip2AuxTimer_old, ctrIp2AuxTimer.Value, ctrIp2AuxTimer.Increment)
         ctrIp2AuxTimer.DecimalPlaces = DecimalPoint(ctrIp2AuxTimer.Value)
-        ac = ctrIp2AuxTimer.Value
+        Ip2AuxTimer_old = ctrIp2AuxTimer.Value
     End Sub
 
     Private Sub ctrIp2TCSDly_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles ctrIp2TCSDly.GotFocus
@@ -163,10 +163,10 @@ Partial Public Class FrmRlySettings1
     End Sub
 
     Private Sub ctrIp2TCSDly_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles ctrIp2TCSDly.ValueChanged
-        ' VarStep sees ad before it is reassigned below.
-        VarStep(ad, ctrIp2TCSDly.Value, ctrIp2TCSDly.Increment)
+        ' VarStep sees Ip2TCSDly_old before it is reassigned below.
+        VarStep(Ip2TCSDly_old, ctrIp2TCSDly.Value, ctrIp2TCSDly.Increment)
         ctrIp2TCSDly.DecimalPlaces = DecimalPoint(ctrIp2TCSDly.Value)
-        ad = ctrIp2TCSDly.Value
+        Ip2TCSDly_old = ctrIp2TCSDly.Value
     End Sub
 
     'end input 2 stuff
@@ -582,9 +582,9 @@ Partial Public Class FrmRlySettings1
     End Sub
 
     Private Sub ctrOp2CBFP_Dly_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles ctrOp2CBFP_Dly.ValueChanged
-        VarStep(ae, ctrOp2CBFP_Dly.Value, ctrOp2CBFP_Dly.Increment)
+        VarStep(Op2CBFP_Dly_old, ctrOp2CBFP_Dly.Value, ctrOp2CBFP_Dly.Increment)
         ctrOp2CBFP_Dly.DecimalPlaces = DecimalPoint(ctrOp2CBFP_Dly.Value)
-        ae = ctrOp2CBFP_Dly.Value
+        Op2CBFP_Dly_old = ctrOp2CBFP_Dly.Value
     End Sub
     ''' <summary>
     ''' Same rules as output 2, using the output 3 controls and GroupBox27. Index -1 or above 3

@@ -8,11 +8,11 @@ Partial Public Class FrmRlySettings1
 #Region "Operate Matrix2"
 #Region "Operate Matrix 3"
     Private Sub ctrOp3CBFP_Dly_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ctrOp3CBFP_Dly.ValueChanged
-        ' Same order as the other ValueChanged handlers: VarStep with the old value in af, then
-        ' DecimalPlaces from the current value, then af updated last.
-        VarStep(af, ctrOp3CBFP_Dly.Value, ctrOp3CBFP_Dly.Increment)
+        ' Same order as the other ValueChanged handlers: VarStep with the old value in Op3CBFP_Dly_old, then
+        ' DecimalPlaces from the current value, then Op3CBFP_Dly_old updated last.
+        VarStep(Op3CBFP_Dly_old, ctrOp3CBFP_Dly.Value, ctrOp3CBFP_Dly.Increment)
         ctrOp3CBFP_Dly.DecimalPlaces = DecimalPoint(ctrOp3CBFP_Dly.Value)
-        af = ctrOp3CBFP_Dly.Value
+        Op3CBFP_Dly_old = ctrOp3CBFP_Dly.Value
     End Sub
 #End Region
 
@@ -171,16 +171,16 @@ Partial Public Class FrmRlySettings1
         key_pressed = 1
     End Sub
     Private Sub ctrOp4CBFP_Dly_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ctrOp4CBFP_Dly.ValueChanged
-        ' VarStep is called before ag is overwritten, so it gets this control's value from its
+        ' VarStep is called before Op4CBFP_Dly_old is overwritten, so it gets this control's value from its
         ' previous change alongside the new value. If the assignment below moved above this call,
         ' both arguments would hold the new value.
-        VarStep(ag, ctrOp4CBFP_Dly.Value, ctrOp4CBFP_Dly.Increment)
+        VarStep(Op4CBFP_Dly_old, ctrOp4CBFP_Dly.Value, ctrOp4CBFP_Dly.Increment)
         ' DecimalPlaces is recomputed from the value after VarStep, so the shown precision follows
         ' the current value rather than a fixed designer setting.
         ctrOp4CBFP_Dly.DecimalPlaces = DecimalPoint(ctrOp4CBFP_Dly.Value)
-        ' Each control keeps its own field for its last value (af, ag, ah, ai through ar). Sharing
+        ' Each control keeps its own field for its last value (its name with _old). Sharing
         ' one field between two controls would give VarStep the other control's earlier value.
-        ag = ctrOp4CBFP_Dly.Value
+        Op4CBFP_Dly_old = ctrOp4CBFP_Dly.Value
     End Sub
 #End Region
 
@@ -314,9 +314,9 @@ Partial Public Class FrmRlySettings1
         key_pressed = 1
     End Sub
     Private Sub ctrOp5CBFP_Dly_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ctrOp5CBFP_Dly.ValueChanged
-        VarStep(ah, ctrOp5CBFP_Dly.Value, ctrOp5CBFP_Dly.Increment)
+        VarStep(Op5CBFP_Dly_old, ctrOp5CBFP_Dly.Value, ctrOp5CBFP_Dly.Increment)
         ctrOp5CBFP_Dly.DecimalPlaces = DecimalPoint(ctrOp5CBFP_Dly.Value)
-        ah = ctrOp5CBFP_Dly.Value
+        Op5CBFP_Dly_old = ctrOp5CBFP_Dly.Value
     End Sub
 #End Region
 #End Region
@@ -390,9 +390,9 @@ Partial Public Class FrmRlySettings1
         key_pressed = 1
     End Sub
     Private Sub ctrILowThreshold_G2_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ctrILowThreshold_G2.ValueChanged
-        VarStep(ai, ctrILowThreshold_G2.Value, ctrILowThreshold_G2.Increment)
+        VarStep(ILowThreshold_G2_old, ctrILowThreshold_G2.Value, ctrILowThreshold_G2.Increment)
         ctrILowThreshold_G2.DecimalPlaces = DecimalPoint(ctrILowThreshold_G2.Value)
-        ai = ctrILowThreshold_G2.Value
+        ILowThreshold_G2_old = ctrILowThreshold_G2.Value
     End Sub
     Private Sub ctrILowDlyType_G2_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ctrILowDlyType_G2.SelectedIndexChanged
         ' Re-evaluates the timing controls when the delay type changes. This has no effect while
@@ -407,9 +407,9 @@ Partial Public Class FrmRlySettings1
         key_pressed = 1
     End Sub
     Private Sub ctrILowTms_G2_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ctrILowTms_G2.ValueChanged
-        VarStep(aj, ctrILowTms_G2.Value, ctrILowTms_G2.Increment)
+        VarStep(ILowTms_G2_old, ctrILowTms_G2.Value, ctrILowTms_G2.Increment)
         ctrILowTms_G2.DecimalPlaces = DecimalPoint(ctrILowTms_G2.Value)
-        aj = ctrILowTms_G2.Value
+        ILowTms_G2_old = ctrILowTms_G2.Value
     End Sub
 
     Private Sub ctrILowDly_G2_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles ctrILowDly_G2.GotFocus
@@ -419,9 +419,9 @@ Partial Public Class FrmRlySettings1
         key_pressed = 1
     End Sub
     Private Sub ctrILowDly_G2_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ctrILowDly_G2.ValueChanged
-        VarStep(ak, ctrILowDly_G2.Value, ctrILowDly_G2.Increment)
+        VarStep(ILowDly_G2_old, ctrILowDly_G2.Value, ctrILowDly_G2.Increment)
         ctrILowDly_G2.DecimalPlaces = DecimalPoint(ctrILowDly_G2.Value)
-        ak = ctrILowDly_G2.Value
+        ILowDly_G2_old = ctrILowDly_G2.Value
     End Sub
 #End Region
 
@@ -455,9 +455,9 @@ Partial Public Class FrmRlySettings1
         key_pressed = 1
     End Sub
     Private Sub ctrIHighThreshold_G2_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ctrIHighThreshold_G2.ValueChanged
-        VarStep(al, ctrIHighThreshold_G2.Value, ctrIHighThreshold_G2.Increment)
+        VarStep(IHighThreshold_G2_old, ctrIHighThreshold_G2.Value, ctrIHighThreshold_G2.Increment)
         ctrIHighThreshold_G2.DecimalPlaces = DecimalPoint(ctrIHighThreshold_G2.Value)
-        al = ctrIHighThreshold_G2.Value
+        IHighThreshold_G2_old = ctrIHighThreshold_G2.Value
     End Sub
 
     Private Sub ctrIHighDly_G2_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles ctrIHighDly_G2.GotFocus
@@ -467,9 +467,9 @@ Partial Public Class FrmRlySettings1
         key_pressed = 1
     End Sub
     Private Sub ctrIHighDly_G2_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ctrIHighDly_G2.ValueChanged
-        VarStep(am, ctrIHighDly_G2.Value, ctrIHighDly_G2.Increment)
+        VarStep(IHighDly_G2_old, ctrIHighDly_G2.Value, ctrIHighDly_G2.Increment)
         ctrIHighDly_G2.DecimalPlaces = DecimalPoint(ctrIHighDly_G2.Value)
-        am = ctrIHighDly_G2.Value
+        IHighDly_G2_old = ctrIHighDly_G2.Value
     End Sub
 #End Region
 
@@ -507,9 +507,9 @@ Partial Public Class FrmRlySettings1
         key_pressed = 1
     End Sub
     Private Sub ctrIxHighThreshold_G2_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ctrIxHighThreshold_G2.ValueChanged
-        VarStep(an, ctrIxHighThreshold_G2.Value, ctrIxHighThreshold_G2.Increment)
+        VarStep(IxHighThreshold_G2_old, ctrIxHighThreshold_G2.Value, ctrIxHighThreshold_G2.Increment)
         ctrIxHighThreshold_G2.DecimalPlaces = DecimalPoint(ctrIxHighThreshold_G2.Value)
-        an = ctrIxHighThreshold_G2.Value
+        IxHighThreshold_G2_old = ctrIxHighThreshold_G2.Value
     End Sub
 
     Private Sub ctrIxHighDly_G2_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles ctrIxHighDly_G2.GotFocus
@@ -519,9 +519,9 @@ Partial Public Class FrmRlySettings1
         key_pressed = 1
     End Sub
     Private Sub ctrIxHighDly_G2_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ctrIxHighDly_G2.ValueChanged
-        VarStep(ao, ctrIxHighDly_G2.Value, ctrIxHighDly_G2.Increment)
+        VarStep(IxHighDly_G2_old, ctrIxHighDly_G2.Value, ctrIxHighDly_G2.Increment)
         ctrIxHighDly_G2.DecimalPlaces = DecimalPoint(ctrIxHighDly_G2.Value)
-        ao = ctrIxHighDly_G2.Value
+        IxHighDly_G2_old = ctrIxHighDly_G2.Value
     End Sub
 #End Region
 
@@ -590,9 +590,9 @@ Partial Public Class FrmRlySettings1
         key_pressed = 1
     End Sub
     Private Sub ctrEFLowThreshold_G2_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ctrEFLowThreshold_G2.ValueChanged
-        VarStep(ap, ctrEFLowThreshold_G2.Value, ctrEFLowThreshold_G2.Increment)
+        VarStep(EFLowThreshold_G2_old, ctrEFLowThreshold_G2.Value, ctrEFLowThreshold_G2.Increment)
         ctrEFLowThreshold_G2.DecimalPlaces = DecimalPoint(ctrEFLowThreshold_G2.Value)
-        ap = ctrEFLowThreshold_G2.Value
+        EFLowThreshold_G2_old = ctrEFLowThreshold_G2.Value
     End Sub
     Private Sub ctrEFLowDlyType_G2_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ctrEFLowDlyType_G2.SelectedIndexChanged
         ' Re-evaluates the timing controls when the delay type changes. This has no effect while
@@ -607,9 +607,9 @@ Partial Public Class FrmRlySettings1
         key_pressed = 1
     End Sub
     Private Sub ctrEFLowTms_G2_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ctrEFLowTms_G2.ValueChanged
-        VarStep(aq, ctrEFLowTms_G2.Value, ctrEFLowTms_G2.Increment)
+        VarStep(EFLowTms_G2_old, ctrEFLowTms_G2.Value, ctrEFLowTms_G2.Increment)
         ctrEFLowTms_G2.DecimalPlaces = DecimalPoint(ctrEFLowTms_G2.Value)
-        aq = ctrEFLowTms_G2.Value
+        EFLowTms_G2_old = ctrEFLowTms_G2.Value
     End Sub
 
     Private Sub ctrEFLowDly_G2_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles ctrEFLowDly_G2.GotFocus
@@ -619,9 +619,9 @@ Partial Public Class FrmRlySettings1
         key_pressed = 1
     End Sub
     Private Sub ctrEFLowDly_G2_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ctrEFLowDly_G2.ValueChanged
-        VarStep(ar, ctrEFLowDly_G2.Value, ctrEFLowDly_G2.Increment)
+        VarStep(EFLowDly_G2_old, ctrEFLowDly_G2.Value, ctrEFLowDly_G2.Increment)
         ctrEFLowDly_G2.DecimalPlaces = DecimalPoint(ctrEFLowDly_G2.Value)
-        ar = ctrEFLowDly_G2.Value
+        EFLowDly_G2_old = ctrEFLowDly_G2.Value
     End Sub
 #End Region
 

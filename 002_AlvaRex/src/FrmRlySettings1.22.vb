@@ -135,11 +135,11 @@ ReadError:
     End Sub
 
     Private Sub ctrCLPUDelay_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ctrCLPUDelay.ValueChanged
-        ' bb still holds the previous value while VarStep and DecimalPoint run. It is updated only
+        ' CLPUDelay_old still holds the previous value while VarStep and DecimalPoint run. It is updated only
         ' afterwards, so keep this order.
-        VarStep(bb, ctrCLPUDelay.Value, ctrCLPUDelay.Increment)
+        VarStep(CLPUDelay_old, ctrCLPUDelay.Value, ctrCLPUDelay.Increment)
         ctrCLPUDelay.DecimalPlaces = DecimalPoint(ctrCLPUDelay.Value)
-        bb = ctrCLPUDelay.Value
+        CLPUDelay_old = ctrCLPUDelay.Value
     End Sub
 
     Private Sub ctrSynTime_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles ctrSynTime.CheckedChanged
@@ -350,29 +350,29 @@ ReadError:
     End Sub
 
     Private Sub ctrEFxHighThreshold_G1_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles ctrEFxHighThreshold_G1.ValueChanged
-        ' Each spin box keeps its own previous value: bc, bd, be and bf. Sharing one between boxes
+        ' Each spin box keeps its own previous value in its _old field. Sharing one between boxes
         ' would step from the wrong value.
-        VarStep(bc, ctrEFxHighThreshold_G1.Value, ctrEFxHighThreshold_G1.Increment)
+        VarStep(EFxHighThreshold_G1_old, ctrEFxHighThreshold_G1.Value, ctrEFxHighThreshold_G1.Increment)
         ctrEFxHighThreshold_G1.DecimalPlaces = DecimalPoint(ctrEFxHighThreshold_G1.Value)
-        bc = ctrEFxHighThreshold_G1.Value
+        EFxHighThreshold_G1_old = ctrEFxHighThreshold_G1.Value
     End Sub
 
     Private Sub ctrEFxHighDly_G1_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles ctrEFxHighDly_G1.ValueChanged
-        VarStep(bd, ctrEFxHighDly_G1.Value, ctrEFxHighDly_G1.Increment)
+        VarStep(EFxHighDly_G1_old, ctrEFxHighDly_G1.Value, ctrEFxHighDly_G1.Increment)
         ctrEFxHighDly_G1.DecimalPlaces = DecimalPoint(ctrEFxHighDly_G1.Value)
-        bd = ctrEFxHighDly_G1.Value
+        EFxHighDly_G1_old = ctrEFxHighDly_G1.Value
     End Sub
 
     Private Sub ctrEFxHighThreshold_G2_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles ctrEFxHighThreshold_G2.ValueChanged
-        VarStep(be, ctrEFxHighThreshold_G2.Value, ctrEFxHighThreshold_G2.Increment)
+        VarStep(EFxHighThreshold_G2_old, ctrEFxHighThreshold_G2.Value, ctrEFxHighThreshold_G2.Increment)
         ctrEFxHighThreshold_G2.DecimalPlaces = DecimalPoint(ctrEFxHighThreshold_G2.Value)
-        be = ctrEFxHighThreshold_G2.Value
+        EFxHighThreshold_G2_old = ctrEFxHighThreshold_G2.Value
     End Sub
 
     Private Sub ctrEFxHighDly_G2_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles ctrEFxHighDly_G2.ValueChanged
-        VarStep(bf, ctrEFxHighDly_G2.Value, ctrEFxHighDly_G2.Increment)
+        VarStep(EFxHighDly_G2_old, ctrEFxHighDly_G2.Value, ctrEFxHighDly_G2.Increment)
         ctrEFxHighDly_G2.DecimalPlaces = DecimalPoint(ctrEFxHighDly_G2.Value)
-        bf = ctrEFxHighDly_G2.Value
+        EFxHighDly_G2_old = ctrEFxHighDly_G2.Value
     End Sub
 
 #End Region

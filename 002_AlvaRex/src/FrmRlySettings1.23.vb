@@ -336,31 +336,29 @@ Partial Public Class FrmRlySettings1
         key_pressed = 1
     End Sub
     ''' <summary>
-    ''' Each numeric box has its own stored-value field (bg here, bh for D1_G2, bi and bj for D2, bk
-    ''' and bl for D3, bm and bn for D4, bo to br for reclaim and inhibit, bs and bt for breaker
-    ''' open and close). Sharing one field between two boxes would hand VarStep the other box's last
+    ''' Each numeric box has its own stored-value field, its name with _old. Sharing one field between two boxes would hand VarStep the other box's last
     ''' value.
     ''' </summary>
     Private Sub ctrARtD1_G1_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ctrARtD1_G1.ValueChanged
-        ' VarStep gets the value stored on the previous change (bg) along with the new Value and
-        ' the Increment. bg is only overwritten two lines later. Moving that assignment above this
+        ' VarStep gets the value stored on the previous change (ARtD1_G1_old) along with the new Value and
+        ' the Increment. ARtD1_G1_old is only overwritten two lines later. Moving that assignment above this
         ' call would give VarStep the new value twice.
-        VarStep(bg, ctrARtD1_G1.Value, ctrARtD1_G1.Increment)
+        VarStep(ARtD1_G1_old, ctrARtD1_G1.Value, ctrARtD1_G1.Increment)
         ' DecimalPlaces is worked out again from the new value on every change, so the number of
         ' shown digits follows the current value.
         ctrARtD1_G1.DecimalPlaces = DecimalPoint(ctrARtD1_G1.Value)
         ' Keeps this value for the next change. CSng narrows the Decimal to Single, so the stored
         ' copy can differ from Value in its last digits.
-        bg = CSng(ctrARtD1_G1.Value)
+        ARtD1_G1_old = CSng(ctrARtD1_G1.Value)
     End Sub
     ''' <summary>
-    ''' Same three steps as D1_G1, using bh. The same rule applies: call VarStep first, store the
+    ''' Same three steps as D1_G1, using ARtD1_G2_old. The same rule applies: call VarStep first, store the
     ''' value last.
     ''' </summary>
     Private Sub ctrARtD1_G2_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ctrARtD1_G2.ValueChanged
-        VarStep(bh, ctrARtD1_G2.Value, ctrARtD1_G2.Increment)
+        VarStep(ARtD1_G2_old, ctrARtD1_G2.Value, ctrARtD1_G2.Increment)
         ctrARtD1_G2.DecimalPlaces = DecimalPoint(ctrARtD1_G2.Value)
-        bh = CSng(ctrARtD1_G2.Value)
+        ARtD1_G2_old = CSng(ctrARtD1_G2.Value)
     End Sub
     Private Sub ctrARtD2_G1_GotFocus(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ctrARtD2_G1.GotFocus
         ctrARtD2_G1.Select(0, 4)
@@ -375,14 +373,14 @@ Partial Public Class FrmRlySettings1
         key_pressed = 1
     End Sub
     Private Sub ctrARtD2_G1_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ctrARtD2_G1.ValueChanged
-        VarStep(bi, ctrARtD2_G1.Value, ctrARtD2_G1.Increment)
+        VarStep(ARtD2_G1_old, ctrARtD2_G1.Value, ctrARtD2_G1.Increment)
         ctrARtD2_G1.DecimalPlaces = DecimalPoint(ctrARtD2_G1.Value)
-        bi = CSng(ctrARtD2_G1.Value)
+        ARtD2_G1_old = CSng(ctrARtD2_G1.Value)
     End Sub
     Private Sub ctrARtD2_G2_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ctrARtD2_G2.ValueChanged
-        VarStep(bj, ctrARtD2_G2.Value, ctrARtD2_G2.Increment)
+        VarStep(ARtD2_G2_old, ctrARtD2_G2.Value, ctrARtD2_G2.Increment)
         ctrARtD2_G2.DecimalPlaces = DecimalPoint(ctrARtD2_G2.Value)
-        bj = CSng(ctrARtD2_G2.Value)
+        ARtD2_G2_old = CSng(ctrARtD2_G2.Value)
     End Sub
     Private Sub ctrARtD3_G1_GotFocus(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ctrARtD3_G1.GotFocus
         ctrARtD3_G1.Select(0, 4)
@@ -391,9 +389,9 @@ Partial Public Class FrmRlySettings1
         key_pressed = 1
     End Sub
     Private Sub ctrARtD3_G1_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ctrARtD3_G1.ValueChanged
-        VarStep(bk, ctrARtD3_G1.Value, ctrARtD3_G1.Increment)
+        VarStep(ARtD3_G1_old, ctrARtD3_G1.Value, ctrARtD3_G1.Increment)
         ctrARtD3_G1.DecimalPlaces = DecimalPoint(ctrARtD3_G1.Value)
-        bk = CSng(ctrARtD3_G1.Value)
+        ARtD3_G1_old = CSng(ctrARtD3_G1.Value)
     End Sub
     Private Sub ctrARtD3_G2_GotFocus(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ctrARtD3_G2.GotFocus
         ctrARtD3_G2.Select(0, 4)
@@ -402,9 +400,9 @@ Partial Public Class FrmRlySettings1
         key_pressed = 1
     End Sub
     Private Sub ctrARtD3_G2_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ctrARtD3_G2.ValueChanged
-        VarStep(bl, ctrARtD3_G2.Value, ctrARtD3_G2.Increment)
+        VarStep(ARtD3_G2_old, ctrARtD3_G2.Value, ctrARtD3_G2.Increment)
         ctrARtD3_G2.DecimalPlaces = DecimalPoint(ctrARtD3_G2.Value)
-        bl = CSng(ctrARtD3_G2.Value)
+        ARtD3_G2_old = CSng(ctrARtD3_G2.Value)
     End Sub
     Private Sub ctrARtD4_G1_GotFocus(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ctrARtD4_G1.GotFocus
         ctrARtD4_G1.Select(0, 4)
@@ -413,9 +411,9 @@ Partial Public Class FrmRlySettings1
         key_pressed = 1
     End Sub
     Private Sub ctrARtD4_G1_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ctrARtD4_G1.ValueChanged
-        VarStep(bm, ctrARtD4_G1.Value, ctrARtD4_G1.Increment)
+        VarStep(ARtD4_G1_old, ctrARtD4_G1.Value, ctrARtD4_G1.Increment)
         ctrARtD4_G1.DecimalPlaces = DecimalPoint(ctrARtD4_G1.Value)
-        bm = CSng(ctrARtD4_G1.Value)
+        ARtD4_G1_old = CSng(ctrARtD4_G1.Value)
     End Sub
     Private Sub ctrARtD4_G2_GotFocus(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ctrARtD4_G2.GotFocus
         ctrARtD4_G2.Select(0, 4)
@@ -424,9 +422,9 @@ Partial Public Class FrmRlySettings1
         key_pressed = 1
     End Sub
     Private Sub ctrARtD4_G2_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ctrARtD4_G2.ValueChanged
-        VarStep(bn, ctrARtD4_G2.Value, ctrARtD4_G2.Increment)
+        VarStep(ARtD4_G2_old, ctrARtD4_G2.Value, ctrARtD4_G2.Increment)
         ctrARtD4_G2.DecimalPlaces = DecimalPoint(ctrARtD4_G2.Value)
-        bn = CSng(ctrARtD4_G2.Value)
+        ARtD4_G2_old = CSng(ctrARtD4_G2.Value)
     End Sub
     Private Sub ctrARReclaimTime_G1_GotFocus(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ctrARReclaimTime_G1.GotFocus
         ctrARReclaimTime_G1.Select(0, 4)
@@ -435,11 +433,11 @@ Partial Public Class FrmRlySettings1
         key_pressed = 1
     End Sub
     Private Sub ctrARReclaimTime_G1_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ctrARReclaimTime_G1.ValueChanged
-        ' Uses bo as the previous value for reclaim time in group 1. As with the delay boxes,
-        ' VarStep runs before bo is updated.
-        VarStep(bo, ctrARReclaimTime_G1.Value, ctrARReclaimTime_G1.Increment)
+        ' Uses ARReclaimTime_G1_old as the previous value for reclaim time in group 1. As with the delay boxes,
+        ' VarStep runs before ARReclaimTime_G1_old is updated.
+        VarStep(ARReclaimTime_G1_old, ctrARReclaimTime_G1.Value, ctrARReclaimTime_G1.Increment)
         ctrARReclaimTime_G1.DecimalPlaces = DecimalPoint(ctrARReclaimTime_G1.Value)
-        bo = CSng(ctrARReclaimTime_G1.Value)
+        ARReclaimTime_G1_old = CSng(ctrARReclaimTime_G1.Value)
     End Sub
     Private Sub ctrARInhibitTime_G1_GotFocus(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ctrARInhibitTime_G1.GotFocus
         ctrARInhibitTime_G1.Select(0, 4)
@@ -448,9 +446,9 @@ Partial Public Class FrmRlySettings1
         key_pressed = 1
     End Sub
     Private Sub ctrARInhibitTime_G1_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ctrARInhibitTime_G1.ValueChanged
-        VarStep(bp, ctrARInhibitTime_G1.Value, ctrARInhibitTime_G1.Increment)
+        VarStep(ARInhibitTime_G1_old, ctrARInhibitTime_G1.Value, ctrARInhibitTime_G1.Increment)
         ctrARInhibitTime_G1.DecimalPlaces = DecimalPoint(ctrARInhibitTime_G1.Value)
-        bp = CSng(ctrARInhibitTime_G1.Value)
+        ARInhibitTime_G1_old = CSng(ctrARInhibitTime_G1.Value)
     End Sub
     Private Sub ctrARReclaimTime_G2_GotFocus(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ctrARReclaimTime_G2.GotFocus
         ctrARReclaimTime_G2.Select(0, 4)
@@ -459,9 +457,9 @@ Partial Public Class FrmRlySettings1
         key_pressed = 1
     End Sub
     Private Sub ctrARReclaimTime_G2_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ctrARReclaimTime_G2.ValueChanged
-        VarStep(bq, ctrARReclaimTime_G2.Value, ctrARReclaimTime_G2.Increment)
+        VarStep(ARReclaimTime_G2_old, ctrARReclaimTime_G2.Value, ctrARReclaimTime_G2.Increment)
         ctrARReclaimTime_G2.DecimalPlaces = DecimalPoint(ctrARReclaimTime_G2.Value)
-        bq = CSng(ctrARReclaimTime_G2.Value)
+        ARReclaimTime_G2_old = CSng(ctrARReclaimTime_G2.Value)
     End Sub
     Private Sub ctrARInhibitTime_G2_GotFocus(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ctrARInhibitTime_G2.GotFocus
         ctrARInhibitTime_G2.Select(0, 4)
@@ -470,9 +468,9 @@ Partial Public Class FrmRlySettings1
         key_pressed = 1
     End Sub
     Private Sub ctrARInhibitTime_G2_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ctrARInhibitTime_G2.ValueChanged
-        VarStep(br, ctrARInhibitTime_G2.Value, ctrARInhibitTime_G2.Increment)
+        VarStep(ARInhibitTime_G2_old, ctrARInhibitTime_G2.Value, ctrARInhibitTime_G2.Increment)
         ctrARInhibitTime_G2.DecimalPlaces = DecimalPoint(ctrARInhibitTime_G2.Value)
-        br = CSng(ctrARInhibitTime_G2.Value)
+        ARInhibitTime_G2_old = CSng(ctrARInhibitTime_G2.Value)
     End Sub
     Private Sub ctrARPhaseCyc_G1_GotFocus(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ctrARPhaseCyc_G1.GotFocus
         ' Phase and earth cycle boxes only get the focus selection. They have no VarStep or
@@ -593,10 +591,10 @@ Partial Public Class FrmRlySettings1
     End Sub
     Private Sub ctrCBOpenTime_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ctrCBOpenTime.ValueChanged
         ' Breaker open time follows the same order as the auto-reclose timers: VarStep with the
-        ' old bs, then DecimalPlaces, then store the value.
-        VarStep(bs, ctrCBOpenTime.Value, ctrCBOpenTime.Increment)
+        ' old CBOpenTime_old, then DecimalPlaces, then store the value.
+        VarStep(CBOpenTime_old, ctrCBOpenTime.Value, ctrCBOpenTime.Increment)
         ctrCBOpenTime.DecimalPlaces = DecimalPoint(ctrCBOpenTime.Value)
-        bs = CSng(ctrCBOpenTime.Value)
+        CBOpenTime_old = CSng(ctrCBOpenTime.Value)
     End Sub
     Private Sub ctrCBCloseTime_GotFocus(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ctrCBCloseTime.GotFocus
         ctrCBCloseTime.Select(0, 4)
@@ -605,11 +603,11 @@ Partial Public Class FrmRlySettings1
         key_pressed = 1
     End Sub
     Private Sub ctrCBCloseTime_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ctrCBCloseTime.ValueChanged
-        ' Breaker close time uses bt in the same order. bt must not be updated before VarStep is
+        ' Breaker close time uses CBCloseTime_old in the same order. CBCloseTime_old must not be updated before VarStep is
         ' called.
-        VarStep(bt, ctrCBCloseTime.Value, ctrCBCloseTime.Increment)
+        VarStep(CBCloseTime_old, ctrCBCloseTime.Value, ctrCBCloseTime.Increment)
         ctrCBCloseTime.DecimalPlaces = DecimalPoint(ctrCBCloseTime.Value)
-        bt = CSng(ctrCBCloseTime.Value)
+        CBCloseTime_old = CSng(ctrCBCloseTime.Value)
     End Sub
     Private Sub ctrCBOperation_GotFocus(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ctrCBOperation.GotFocus
         ' Selects five characters here, where the timer boxes select four.

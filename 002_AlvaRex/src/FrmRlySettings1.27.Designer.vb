@@ -18,43 +18,43 @@ Partial Class FrmRlySettings1
     Private components As System.ComponentModel.IContainer
 
     ' Previous value of each spin box, handed to VarStep and CTStep
-    Dim aa As Single
-    Dim ab As Single
-    Dim ac As Single
-    Dim ad As Single
-    Dim ae As Single
-    Dim af As Single
-    Dim ag As Single
-    Dim ah As Single
-    Dim ai As Single
-    Dim aj As Single
-    Dim ak As Single
-    Dim al As Single
-    Dim am As Single
-    Dim an As Single
-    Dim ao As Single
-    Dim ap As Single
-    Dim aq As Single
-    Dim ar As Single
-    Dim bb As Single
-    Dim bc As Single
-    Dim bd As Single
-    Dim be As Single
-    Dim bf As Single
-    Dim bg As Single
-    Dim bh As Single
-    Dim bi As Single
-    Dim bj As Single
-    Dim bk As Single
-    Dim bl As Single
-    Dim bm As Single
-    Dim bn As Single
-    Dim bo As Single
-    Dim bp As Single
-    Dim bq As Single
-    Dim br As Single
-    Dim bs As Single
-    Dim bt As Single
+    Dim Ip1AuxTimer_old As Single
+    Dim Ip1TCSDly_old As Single
+    Dim Ip2AuxTimer_old As Single
+    Dim Ip2TCSDly_old As Single
+    Dim Op2CBFP_Dly_old As Single
+    Dim Op3CBFP_Dly_old As Single
+    Dim Op4CBFP_Dly_old As Single
+    Dim Op5CBFP_Dly_old As Single
+    Dim ILowThreshold_G2_old As Single
+    Dim ILowTms_G2_old As Single
+    Dim ILowDly_G2_old As Single
+    Dim IHighThreshold_G2_old As Single
+    Dim IHighDly_G2_old As Single
+    Dim IxHighThreshold_G2_old As Single
+    Dim IxHighDly_G2_old As Single
+    Dim EFLowThreshold_G2_old As Single
+    Dim EFLowTms_G2_old As Single
+    Dim EFLowDly_G2_old As Single
+    Dim CLPUDelay_old As Single
+    Dim EFxHighThreshold_G1_old As Single
+    Dim EFxHighDly_G1_old As Single
+    Dim EFxHighThreshold_G2_old As Single
+    Dim EFxHighDly_G2_old As Single
+    Dim ARtD1_G1_old As Single
+    Dim ARtD1_G2_old As Single
+    Dim ARtD2_G1_old As Single
+    Dim ARtD2_G2_old As Single
+    Dim ARtD3_G1_old As Single
+    Dim ARtD3_G2_old As Single
+    Dim ARtD4_G1_old As Single
+    Dim ARtD4_G2_old As Single
+    Dim ARReclaimTime_G1_old As Single
+    Dim ARInhibitTime_G1_old As Single
+    Dim ARReclaimTime_G2_old As Single
+    Dim ARInhibitTime_G2_old As Single
+    Dim CBOpenTime_old As Single
+    Dim CBCloseTime_old As Single
     Dim ECTPri_old As Single
     Dim EFHighDly_G1_old As Single
     Dim EFHighThreshold_G1_old As Single
@@ -72,11 +72,11 @@ Partial Class FrmRlySettings1
     Dim IxHighDly_G1_old As Single
     Dim IxHighThreshold_G1_old As Single
     Dim LCTPri_old As Single
-    Dim t As Single
-    Dim u As Single
-    Dim v As Single
-    Dim w As Single
-    Dim z As Single
+    Dim I2LowTMS_G1_old As Single
+    Dim I2LowDly_G1_old As Single
+    Dim I2HighThreshold_G1_old As Single
+    Dim I2HighDly_G1_old As Single
+    Dim ThmlThreshold_G1_old As Single
 
     Friend WithEvents AboutToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents Button3 As System.Windows.Forms.Button
