@@ -381,28 +381,26 @@ namespace PQDifTool
             RMSCounter = 0;
             foreach (var channel in AnalogChannels)
             {
-                var rms = Convert.ToDouble(0);
-                
                 // Sums are keyed by the untrimmed channel id, while table columns use the trimmed
                 // id.
                 if(RMSValue.ContainsKey(channel.Ch_id))
-                    RMSValue[channel.Ch_id] = rms;
+                    RMSValue[channel.Ch_id] = 0;
                 else
-                    RMSValue.Add(channel.Ch_id, rms);
+                    RMSValue.Add(channel.Ch_id, 0);
             }
 
             foreach (DataRow a in mDataTable.Rows)
             {
-                Double tmp = 0;
+                Double square = 0;
                 if(DateTime.Compare(Convert.ToDateTime(a[COL_DATETIME], CultureInfo.InvariantCulture), startTime) >= 0
                     && DateTime.Compare(Convert.ToDateTime(a[COL_DATETIME], CultureInfo.InvariantCulture), endTime) <= 0)
                 {
                     foreach (var channel in AnalogChannels)
                     {
-                        tmp = Convert.ToDouble(a[channel.Ch_id.Trim()], CultureInfo.InvariantCulture) * Convert.ToDouble(a[channel.Ch_id.Trim()], CultureInfo.InvariantCulture);
+                        square = Convert.ToDouble(a[channel.Ch_id.Trim()], CultureInfo.InvariantCulture) * Convert.ToDouble(a[channel.Ch_id.Trim()], CultureInfo.InvariantCulture);
 
                         if(RMSValue.ContainsKey(channel.Ch_id))
-                            RMSValue[channel.Ch_id] += Convert.ToDouble(tmp, CultureInfo.InvariantCulture);
+                            RMSValue[channel.Ch_id] += square;
                     }
                     // One count per row in range, shared by all channels since every channel has a
                     // value in every row.
@@ -418,8 +416,8 @@ namespace PQDifTool
         public double getRMSValue(string channel_ID)
         {
             if(RMSValue.ContainsKey(channel_ID))
-                return Convert.ToDouble(Math.Sqrt((RMSValue[channel_ID] / RMSCounter)), CultureInfo.InvariantCulture);
-            return Convert.ToDouble(0);
+                return Math.Sqrt(RMSValue[channel_ID] / RMSCounter);
+            return 0;
         }
         #endregion
 
