@@ -1,4 +1,0 @@
-Partial Class FrmRlyStatus1
-    Inherits System.Windows.Forms.Form
-
-End Class
