@@ -10,7 +10,7 @@ runner="$packages/xunit.runner.console/2.9.3/tools/net48/xunit.console.exe"
 # The tests write the registry: Mono keeps it under the home folder, so give them one of their own.
 home=$(mktemp -d)
 passed=0; failed=0
-for dll in 001_PQDifTool/tests/bin/Debug/net48/PQDifTool.Tests.dll 002_AlvaRex/tests/bin/Debug/net48/AlvaRex.Tests.dll; do
+for dll in PQDifTool/tests/bin/Debug/net48/PQDifTool.Tests.dll AlvaRex/tests/bin/Debug/net48/AlvaRex.Tests.dll; do
   out=$(HOME="$home" LD_PRELOAD="$PWD/stubs/relay/ptyioctl.so" MONO_IOMAP=all timeout 1200 xvfb-run -a mono "$runner" "$dll" -noshadow 2>&1)
   echo "$out"
   summary=$(echo "$out" | grep -oE 'Total: [0-9]+, Errors: [0-9]+, Failed: [0-9]+, Skipped: [0-9]+' | tail -1)

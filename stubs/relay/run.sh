@@ -16,7 +16,7 @@ ROOT=$(cd "$HERE/../.." && pwd)
 PORT=${PORT:-/dev/ttyUSB0}
 PRELOAD="$HERE/ptyioctl.so"
 RELAY_EXE="$HERE/bin/Debug/net48/relay.exe"
-APP_DIR="$ROOT/002_AlvaRex/src/bin/Debug/net48"
+APP_DIR="$ROOT/AlvaRex/src/bin/Debug/net48"
 APP_EXE="$APP_DIR/AlvaRex.exe"
 
 if [ ! -f "$PRELOAD" ]; then
@@ -26,7 +26,7 @@ if [ ! -f "$RELAY_EXE" ]; then
     dotnet build "$HERE/relay.vbproj"
 fi
 if [ ! -f "$APP_EXE" ]; then
-    echo "run.sh: $APP_EXE not found; build 002_AlvaRex first" >&2
+    echo "run.sh: $APP_EXE not found; build AlvaRex first" >&2
     exit 1
 fi
 if [ -e "$PORT" ] && [ ! -L "$PORT" ]; then
