@@ -22,20 +22,20 @@ Partial Public Class FrmRlySettings1
         Me.Cursor = Cursors.WaitCursor
 
         Dim index As Integer
-        Dim temp_data5 As Integer
+        Dim ModelChecked As Integer
         'Get Device code
         reply_flag = False
         ' Up to six attempts. A result of 2 stops at once with err_flag 1 and reply_flag still
         ' False, so the error path reports a wrong target rather than a plain read error; any
         ' result other than 1 or 2 retries.
         For index = 0 To 5
-            temp_data5 = check_model_1()
-            If temp_data5 = 1 Then
+            ModelChecked = check_model_1()
+            If ModelChecked = 1 Then
                 reply_flag = True
                 err_flag = 0
                 check_model()
                 Exit For
-            ElseIf temp_data5 = 2 Then
+            ElseIf ModelChecked = 2 Then
                 err_flag = 1
                 Exit For
             End If
