@@ -46,7 +46,7 @@ namespace PQDifTool
         string mCfgFilepath = string.Empty;
         string mDataFilepath = string.Empty;
         DataTable mDataTable;
-        Dictionary<string, double> RMSValue = new Dictionary<string, double>();
+        Dictionary<string, double> SumOfSquares = new Dictionary<string, double>();
         int RMSCounter;
         List<Color> mSeriesColor = new List<Color>
         {
@@ -292,7 +292,7 @@ namespace PQDifTool
 
         public void LoadDataFile()
         {
-            Stream cfgStream = new FileStream(mDataFilepath, FileMode.Open, FileAccess.Read);
+            Stream dataStream = new FileStream(mDataFilepath, FileMode.Open, FileAccess.Read);
             string line;
             int rowCount = 1;
             
@@ -364,7 +364,7 @@ namespace PQDifTool
                     // Add new row to data table
                     mDataTable.Rows.Add(newrow);
                 }
-                cfgStream.Close();
+                dataStream.Close();
                 // Marks all loaded rows as unchanged so later edits can be tracked against the
                 // loaded data.
                 mDataTable.AcceptChanges();
@@ -383,24 +383,24 @@ namespace PQDifTool
             {
                 // Sums are keyed by the untrimmed channel id, while table columns use the trimmed
                 // id.
-                if(RMSValue.ContainsKey(channel.Ch_id))
-                    RMSValue[channel.Ch_id] = 0;
+                if(SumOfSquares.ContainsKey(channel.Ch_id))
+                    SumOfSquares[channel.Ch_id] = 0;
                 else
-                    RMSValue.Add(channel.Ch_id, 0);
+                    SumOfSquares.Add(channel.Ch_id, 0);
             }
 
-            foreach (DataRow a in mDataTable.Rows)
+            foreach (DataRow row in mDataTable.Rows)
             {
                 Double square = 0;
-                if(DateTime.Compare(Convert.ToDateTime(a[COL_DATETIME], CultureInfo.InvariantCulture), startTime) >= 0
-                    && DateTime.Compare(Convert.ToDateTime(a[COL_DATETIME], CultureInfo.InvariantCulture), endTime) <= 0)
+                if(DateTime.Compare(Convert.ToDateTime(row[COL_DATETIME], CultureInfo.InvariantCulture), startTime) >= 0
+                    && DateTime.Compare(Convert.ToDateTime(row[COL_DATETIME], CultureInfo.InvariantCulture), endTime) <= 0)
                 {
                     foreach (var channel in AnalogChannels)
                     {
-                        square = Convert.ToDouble(a[channel.Ch_id.Trim()], CultureInfo.InvariantCulture) * Convert.ToDouble(a[channel.Ch_id.Trim()], CultureInfo.InvariantCulture);
+                        square = Convert.ToDouble(row[channel.Ch_id.Trim()], CultureInfo.InvariantCulture) * Convert.ToDouble(row[channel.Ch_id.Trim()], CultureInfo.InvariantCulture);
 
-                        if(RMSValue.ContainsKey(channel.Ch_id))
-                            RMSValue[channel.Ch_id] += square;
+                        if(SumOfSquares.ContainsKey(channel.Ch_id))
+                            SumOfSquares[channel.Ch_id] += square;
                     }
                     // One count per row in range, shared by all channels since every channel has a
                     // value in every row.
@@ -415,8 +415,8 @@ namespace PQDifTool
         /// </summary>
         public double getRMSValue(string channel_ID)
         {
-            if(RMSValue.ContainsKey(channel_ID))
-                return Math.Sqrt(RMSValue[channel_ID] / RMSCounter);
+            if(SumOfSquares.ContainsKey(channel_ID))
+                return Math.Sqrt(SumOfSquares[channel_ID] / RMSCounter);
             return 0;
         }
         #endregion
