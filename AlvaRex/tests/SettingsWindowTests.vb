@@ -184,7 +184,7 @@ Public Class SettingsWindowTests
     End Sub
 
     <Fact>
-    Public Sub Job1_the_communication_settings_are_saved_shown_in_the_status_bar_and_kept_after_a_restart()
+    Public Sub the_communication_settings_are_saved_shown_in_the_status_bar_and_kept_after_a_restart()
         Relay("--address", "7")
         Registry.CurrentUser.DeleteSubKeyTree(COMM_KEY)     ' nothing saved yet
         CommPort = "none"
@@ -234,7 +234,7 @@ Public Class SettingsWindowTests
     End Sub
 
     <Fact>
-    Public Sub Job2_opening_the_window_reads_the_relay_and_shows_the_parts_the_device_has()
+    Public Sub opening_the_window_reads_the_relay_and_shows_the_parts_the_device_has()
         ' A big-panel relay with inrush blocking fills every page with its own values
         Relay("--device", "00020300", "--version", "00011000")
         Open()
@@ -268,7 +268,7 @@ Public Class SettingsWindowTests
     End Sub
 
     <Fact>
-    Public Sub Job3_Read_from_Relay_reads_it_again_on_demand()
+    Public Sub Read_from_Relay_reads_it_again_on_demand()
         Relay()
         Open()
         Put_values(Values_b)
@@ -288,7 +288,7 @@ Public Class SettingsWindowTests
     End Sub
 
     <Fact>
-    Public Sub Job4_each_write_button_sends_its_page_after_confirmation_and_a_new_read_shows_it()
+    Public Sub each_write_button_sends_its_page_after_confirmation_and_a_new_read_shows_it()
         ' The relay's settings blocks hold assorted words, so the window holds more than defaults
         Relay()
         Dim rnd As New Random(5)
@@ -335,7 +335,7 @@ Public Class SettingsWindowTests
     End Sub
 
     <Fact>
-    Public Sub Job5_saved_settings_load_back_into_the_window_and_a_stray_value_takes_its_default()
+    Public Sub saved_settings_load_back_into_the_window_and_a_stray_value_takes_its_default()
         Relay()
         Open()
         Dim file As String = IO.Path.Combine(IO.Path.GetTempPath(), Guid.NewGuid().ToString("N") & ".txt")
@@ -355,7 +355,7 @@ Public Class SettingsWindowTests
     End Sub
 
     <Fact>
-    Public Sub Job6_Reset_Relay_Password_sends_its_command_after_confirmation()
+    Public Sub Reset_Relay_Password_sends_its_command_after_confirmation()
         Relay("--verbose")
         Open()
         Using New Answering(Sub(f) Click(f, "Cancel"))
@@ -372,7 +372,7 @@ Public Class SettingsWindowTests
     End Sub
 
     <Fact>
-    Public Sub Job7_the_time_sync_button_sets_the_relays_clock_to_the_PCs()
+    Public Sub the_time_sync_button_sets_the_relays_clock_to_the_PCs()
         Relay()
         Open()
         Put(&H206, 1, &H203, &H405, 6000)
@@ -383,7 +383,7 @@ Public Class SettingsWindowTests
     End Sub
 
     <Fact>
-    Public Sub Job8_a_double_click_on_the_port_label_closes_the_port_unless_auto_update_holds_it()
+    Public Sub a_double_click_on_the_port_label_closes_the_port_unless_auto_update_holds_it()
         Relay()
         Open()
         Assert.True(OpenSerialPort())
@@ -402,7 +402,7 @@ Public Class SettingsWindowTests
     End Sub
 
     <Fact>
-    Public Sub Job9_the_window_applies_its_field_rules_as_a_user_meets_them()
+    Public Sub the_window_applies_its_field_rules_as_a_user_meets_them()
         Relay()
         Open()
         ' Yes/No enables a function's settings; an input's function shows only its own options
