@@ -399,24 +399,24 @@ WriteDone:
     End Sub
 
     ''' <summary>
-    ''' Only one serial-writer window is kept in Form8. A closed form stays referenced but is
+    ''' Only one serial-writer window is kept in SerialWriterForm. A closed form stays referenced but is
     ''' disposed, and a disposed form cannot be shown again. So a new one is created when the old
     ''' one is disposed or when none exists.
     ''' </summary>
     Private Sub Button5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnChgSerial.Click
-        If IsNothing(Form8) = False Then
-            If Form8.IsDisposed = False Then
+        If IsNothing(SerialWriterForm) = False Then
+            If SerialWriterForm.IsDisposed = False Then
                 ' Restoring WindowState to Normal brings back a minimized window before it is
                 ' brought to the front.
-                Form8.WindowState = FormWindowState.Normal
-                Form8.BringToFront()
+                SerialWriterForm.WindowState = FormWindowState.Normal
+                SerialWriterForm.BringToFront()
             Else
-                Form8 = New FrmSerialWriter
-                Form8.Show()
+                SerialWriterForm = New FrmSerialWriter
+                SerialWriterForm.Show()
             End If
         Else
-            Form8 = New FrmSerialWriter
-            Form8.Show()
+            SerialWriterForm = New FrmSerialWriter
+            SerialWriterForm.Show()
         End If
     End Sub
 

@@ -64,7 +64,7 @@ Partial Class FrmRlyStatus1
         Me.lbl_Thermal = New System.Windows.Forms.Label()
         Me.Label2 = New System.Windows.Forms.Label()
         Me.Label3 = New System.Windows.Forms.Label()
-        Me.bthRstThml = New System.Windows.Forms.Button()
+        Me.btnRstThml = New System.Windows.Forms.Button()
         Me.GroupBox4 = New System.Windows.Forms.GroupBox()
         Me.Label9 = New System.Windows.Forms.Label()
         Me.lbl_Rly5 = New System.Windows.Forms.Label()
@@ -753,15 +753,15 @@ Partial Class FrmRlyStatus1
         Me.Label3.TabIndex = 23
         Me.Label3.Text = "%"
         '
-        'bthRstThml
+        'btnRstThml
         '
-        Me.bthRstThml.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.bthRstThml.Location = New System.Drawing.Point(15, 95)
-        Me.bthRstThml.Name = "bthRstThml"
-        Me.bthRstThml.Size = New System.Drawing.Size(111, 29)
-        Me.bthRstThml.TabIndex = 24
-        Me.bthRstThml.Text = "Reset Thermal"
-        Me.bthRstThml.UseVisualStyleBackColor = True
+        Me.btnRstThml.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.btnRstThml.Location = New System.Drawing.Point(15, 95)
+        Me.btnRstThml.Name = "btnRstThml"
+        Me.btnRstThml.Size = New System.Drawing.Size(111, 29)
+        Me.btnRstThml.TabIndex = 24
+        Me.btnRstThml.Text = "Reset Thermal"
+        Me.btnRstThml.UseVisualStyleBackColor = True
         '
         'GroupBox4
         '
@@ -1226,7 +1226,7 @@ Partial Class FrmRlyStatus1
         Me.GroupBox8.Controls.Add(Me.Label2)
         Me.GroupBox8.Controls.Add(Me.Label3)
         Me.GroupBox8.Controls.Add(Me.lbl_Thermal)
-        Me.GroupBox8.Controls.Add(Me.bthRstThml)
+        Me.GroupBox8.Controls.Add(Me.btnRstThml)
         Me.GroupBox8.Font = New System.Drawing.Font("Arial", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.GroupBox8.Location = New System.Drawing.Point(341, 321)
         Me.GroupBox8.Name = "GroupBox8"
@@ -1863,7 +1863,7 @@ Partial Class FrmRlyStatus1
     Friend WithEvents lbl_Thermal As System.Windows.Forms.Label
     Friend WithEvents Label2 As System.Windows.Forms.Label
     Friend WithEvents Label3 As System.Windows.Forms.Label
-    Friend WithEvents bthRstThml As System.Windows.Forms.Button
+    Friend WithEvents btnRstThml As System.Windows.Forms.Button
     Friend WithEvents GroupBox4 As System.Windows.Forms.GroupBox
     Friend WithEvents Label9 As System.Windows.Forms.Label
     Friend WithEvents lbl_Rly5 As System.Windows.Forms.Label

@@ -196,8 +196,6 @@ Partial Public Class FrmRlyStatus1
         Dim read_rcrd As Boolean
         Dim first As Integer
         Dim n As Integer
-        Dim hi As Byte
-        Dim lo As Byte
 
         If OpenSerialPort() = False Then
             Clear_requests()
@@ -314,9 +312,7 @@ Partial Public Class FrmRlyStatus1
                 verify = False
                 For j = 0 To 5
                     Dim cmd() As Byte = {CByte(RelayAddress), 3, 0, 0, 0, CByte(RCRD_REGS * n), 0, 0}
-                    Split_Int(RCRD_START + RCRD_REGS * first, hi, lo)
-                    cmd(2) = hi
-                    cmd(3) = lo
+                    Split_Int(RCRD_START + RCRD_REGS * first, cmd(2), cmd(3))
                     If SendSerialData(cmd) = 1 Then
                         Array.Copy(rx_data, 3, rcrd_data, 2 * RCRD_REGS * first, 2 * RCRD_REGS * n)
                         verify = True
@@ -376,14 +372,10 @@ quit:
     ''' </summary>
     Private Function Record_listed(ByVal i As Integer) As Boolean
         Dim j As Integer
-        Dim hi As Byte
-        Dim lo As Byte
         If i < 0 Or i >= RCRD_count Then Return False
         For j = 0 To 5
             Dim cmd() As Byte = {CByte(RelayAddress), 3, 0, 0, 0, RCRD_REGS, 0, 0}
-            Split_Int(RCRD_START + RCRD_REGS * i, hi, lo)
-            cmd(2) = hi
-            cmd(3) = lo
+            Split_Int(RCRD_START + RCRD_REGS * i, cmd(2), cmd(3))
             If SendSerialData(cmd) = 1 Then
                 Return rx_data(3) + 2000 = RCRD_Year(i) And rx_data(4) = RCRD_Month(i) _
                     And rx_data(5) = RCRD_Day(i) And rx_data(6) = RCRD_Hour(i) _
@@ -779,7 +771,7 @@ quit:
         Ask_and_request("Reset maximum and average currents?", "Confirm Reset", ResetMaxAvgRq, 1)
     End Sub
 
-    Private Sub bthRstThml_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles bthRstThml.Click
+    Private Sub btnRstThml_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnRstThml.Click
         Ask_and_request("Reset thermal capacity used to 0%?", "Confirm Reset", ResetThmlRq, 1)
     End Sub
 

@@ -306,7 +306,7 @@ Partial Module Global_Module
     Public User_Pswd_option As Boolean
     Public allow_remote_trip As Boolean
 
-    Public Form8 As FrmSerialWriter
+    Public SerialWriterForm As FrmSerialWriter
 
     ''' <summary>
     ''' Reads the communication settings that Frm_comm_setting saves; a value never saved keeps its
@@ -577,10 +577,9 @@ Partial Module Global_Module
                 Dim parts() As String = line.Split("="c)
                 values.Add(parts(0).Trim(), parts(1).Trim())
             Next
-            Dim fields As List(Of Reflection.FieldInfo) = Setting_fields()
             ' Nothing changes unless the whole file is good
             Dim converted As New Dictionary(Of Reflection.FieldInfo, Object)
-            For Each f As Reflection.FieldInfo In fields
+            For Each f As Reflection.FieldInfo In Setting_fields()
                 If values.ContainsKey(f.Name) Then converted.Add(f, Convert.ChangeType(values(f.Name), f.FieldType))
             Next
             If converted.Count <> values.Count Then Return 0

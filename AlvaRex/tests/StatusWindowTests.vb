@@ -56,7 +56,7 @@ Public Class StatusWindowTests
     End Sub
 
     <Fact>
-    Public Sub Job1_Update_Now_shows_the_status_and_records_and_a_silent_relay_changes_nothing()
+    Public Sub Update_Now_shows_the_status_and_records_and_a_silent_relay_changes_nothing()
         Dim line As RelayLine = Open_window(New FrmRlyStatus1(), "--device", "00020300", "--il1", "12.34",
             "--il2", "5.5", "--il3", "7", "--i0", "0.25", "--freq", "49.98", "--thermal", "42",
             "--inputs", "5", "--group", "2", "--records", "3", "--cb-open-ms", "41", "--cb-ops", "7")
@@ -104,7 +104,7 @@ Public Class StatusWindowTests
     End Sub
 
     <Fact>
-    Public Sub Job2_Auto_Update_repeats_at_the_interval_until_StopAutoUpdate()
+    Public Sub Auto_Update_repeats_at_the_interval_until_StopAutoUpdate()
         ' StopAutoUpdate works on the program's own instance of the window
         Open_window(AlvaRex.My.MyProject.Forms.FrmRlyStatus1, "--device", "00020100", "--il1", "12.34")
 
@@ -130,7 +130,7 @@ Public Class StatusWindowTests
     End Sub
 
     <Fact>
-    Public Sub Job3_each_command_asks_is_sent_and_the_update_shows_its_effect()
+    Public Sub each_command_asks_is_sent_and_the_update_shows_its_effect()
         Open_window(New FrmRlyStatus1(), "--il1", "10", "--thermal", "90", "--records", "3")
         Set_current(0, 30)
         Set_current(0, 10)
@@ -138,7 +138,7 @@ Public Class StatusWindowTests
         Assert.Equal("30.00", window.lbl_IL1_Max.Text)
 
         Using answer As New Answering(Sub(f) Click(f, "Cancel"))
-            window.bthRstThml.PerformClick()
+            window.btnRstThml.PerformClick()
             Assert.Equal(1, answer.Captions.Count)
         End Using
         Assert.Equal("90", window.lbl_Thermal.Text)
@@ -147,7 +147,7 @@ Public Class StatusWindowTests
             window.btnRstMaxAvg.PerformClick()
             Assert.Equal("10.00", window.lbl_IL1_Max.Text)
 
-            window.bthRstThml.PerformClick()
+            window.btnRstThml.PerformClick()
             Assert.Equal("0", window.lbl_Thermal.Text)
 
             window.ListBox1.SelectedIndex = 1
@@ -171,7 +171,7 @@ Public Class StatusWindowTests
     End Sub
 
     <Fact>
-    Public Sub Job3_Remote_Trip_is_refused_to_a_user_level_login_unless_allowed()
+    Public Sub Remote_Trip_is_refused_to_a_user_level_login_unless_allowed()
         Open_window(New FrmRlyStatus1())
         access_level = 1
         allow_remote_trip = False
@@ -191,7 +191,7 @@ Public Class StatusWindowTests
     End Sub
 
     <Fact>
-    Public Sub Job4_the_thermal_label_shows_the_relays_alarm_and_trip_levels()
+    Public Sub the_thermal_label_shows_the_relays_alarm_and_trip_levels()
         Open_window(New FrmRlyStatus1(), "--thermal", "50", "--thml-alarm", "70", "--thml-trip", "90")
         window.BtnUpdateStatus.PerformClick()
         Assert.Equal("50", window.lbl_Thermal.Text)
@@ -207,7 +207,7 @@ Public Class StatusWindowTests
     End Sub
 
     <Fact>
-    Public Sub Job5_Communication_Settings_About_and_Exit_and_closing_releases_the_port()
+    Public Sub Communication_Settings_About_and_Exit_and_closing_releases_the_port()
         Dim line As RelayLine = Open_window(New FrmRlyStatus1())
         Using answer As New Answering(Sub(f) Click(f, "Cancel"))
             window.CommunicationSettingToolStripMenuItem.PerformClick()
