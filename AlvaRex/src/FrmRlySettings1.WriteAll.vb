@@ -1030,22 +1030,9 @@ E_Write:
     End Sub
 
     ''' <summary>
-    ''' Shows the link settings in StatusLabel2. An empty CommPort shows N/A. In VB a Nothing string
-    ''' compares equal to "", so Nothing also shows N/A.
+    ''' Shows the link settings in StatusLabel2.
     ''' </summary>
     Private Sub Show_Comm_setting()
-        Dim CommText As String
-        CommText = "Address: " & RelayAddress 'Address
-        CommText &= "  Baud Rate: " & BRATE(BaudRate) & "bps" 'Baud Rate
-        CommText &= "  Parity: " & PRITY_SHOW(Parity)          'Parity
-        CommText &= "  Stop bit: " & SBIT(StopBit)             'Stop Bit
-
-        If (CommPort <> "") Then
-            CommText &= "  Port: " & CommPort
-        Else
-            CommText &= "  Port: N/A"
-        End If
-        StatusLabel2.Text = CommText
-
+        StatusLabel2.Text = Comm_setting_text()
     End Sub
 End Class

@@ -727,17 +727,7 @@ quit:
     End Sub
 
     Private Sub Show_Comm_setting()
-        Dim CommText As String
-        CommText = "Address: " & RelayAddress
-        CommText &= "  Baud Rate: " & BRATE(BaudRate) & "bps"
-        CommText &= "  Parity: " & PRITY_SHOW(Parity)
-        CommText &= "  Stop bit: " & SBIT(StopBit)
-        If (CommPort <> "") Then
-            CommText &= "  Port: " & CommPort
-        Else
-            CommText &= "  Port: N/A"
-        End If
-        StatusLabel2.Text = CommText
+        StatusLabel2.Text = Comm_setting_text()
     End Sub
 
     Private Sub Show_Port_state()

@@ -326,6 +326,25 @@ Partial Module Global_Module
         key.Close()
     End Sub
 
+    ''' <summary>
+    ''' The link settings as the status bars show them. An empty CommPort shows N/A. In VB a
+    ''' Nothing string compares equal to "", so Nothing also shows N/A.
+    ''' </summary>
+    Public Function Comm_setting_text() As String
+        Dim CommText As String
+        CommText = "Address: " & RelayAddress 'Address
+        CommText &= "  Baud Rate: " & BRATE(BaudRate) & "bps" 'Baud Rate
+        CommText &= "  Parity: " & PRITY_SHOW(Parity)          'Parity
+        CommText &= "  Stop bit: " & SBIT(StopBit)             'Stop Bit
+
+        If (CommPort <> "") Then
+            CommText &= "  Port: " & CommPort
+        Else
+            CommText &= "  Port: N/A"
+        End If
+        Return CommText
+    End Function
+
     Public Function WriteToRegistry(ByVal Hive As RegistryHive, ByVal KeyName As String, ByVal ValueName As String, ByVal Value As Object) As Boolean
         Try
             Using key As RegistryKey = RegistryKey.OpenBaseKey(Hive, RegistryView.Default).CreateSubKey(KeyName)
