@@ -657,8 +657,8 @@ Module Default_Module
 
     ''' <summary>
     ''' Returns how many current settings differ from their defaults. 0 means every compared setting
-    ''' matches. The result is a count, not an error code. 232 comparisons are always made, 24 more
-    ''' when BIGPANEL = 1, and 4 more when Inrush_Blk = 1, so the result runs from 0 to 260. If
+    ''' matches. The result is a count, not an error code. 234 comparisons are always made, 24 more
+    ''' when BIGPANEL = 1, and 4 more when Inrush_Blk = 1, so the result runs from 0 to 262. If
     ''' prepare_default has not run, every nonzero setting counts.
     ''' </summary>
     Public Function VerifyDefaultSetting() As Integer
@@ -831,6 +831,7 @@ Module Default_Module
         If EFHighDly_G1 <> EFHighDly_G1_2 Then iError += 1
 
         If EFxHighYesNo_G1 <> EFxHighYesNo_G1_2 Then iError += 1
+        If EFxHighSample_G1 <> EFxHighSample_G1_2 Then iError += 1
         If EFxHighThreshold_G1 <> EFxHighThreshold_G1_2 Then iError += 1
         If EFxHighDly_G1 <> EFxHighDly_G1_2 Then iError += 1
 
@@ -878,6 +879,7 @@ Module Default_Module
         If EFHighDly_G2 <> EFHighDly_G2_2 Then iError += 1
 
         If EFxHighYesNo_G2 <> EFxHighYesNo_G2_2 Then iError += 1
+        If EFxHighSample_G2 <> EFxHighSample_G2_2 Then iError += 1
         If EFxHighThreshold_G2 <> EFxHighThreshold_G2_2 Then iError += 1
         If EFxHighDly_G2 <> EFxHighDly_G2_2 Then iError += 1
 
@@ -1153,6 +1155,7 @@ Module Default_Module
         EFHighDly_G1 = EFHighDly_G1_2
 
         EFxHighYesNo_G1 = EFxHighYesNo_G1_2
+        EFxHighSample_G1 = EFxHighSample_G1_2
         EFxHighThreshold_G1 = EFxHighThreshold_G1_2
         EFxHighDly_G1 = EFxHighDly_G1_2
 
@@ -1200,6 +1203,7 @@ Module Default_Module
         EFHighDly_G2 = EFHighDly_G2_2
 
         EFxHighYesNo_G2 = EFxHighYesNo_G2_2
+        EFxHighSample_G2 = EFxHighSample_G2_2
         EFxHighThreshold_G2 = EFxHighThreshold_G2_2
         EFxHighDly_G2 = EFxHighDly_G2_2
 
