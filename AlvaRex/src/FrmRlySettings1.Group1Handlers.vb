@@ -116,7 +116,7 @@ Partial Public Class FrmRlySettings1
         ' Without it, the step size chosen on arrival at 1000 would overshoot or undershoot in the
         ' other direction. For example, going up with a step of 1 would give 1001.
         If key_pressed = 0 Then
-            If old_value = 1000 Then
+            If old_value = 1000 AndAlso new_value <> old_value Then
                 If new_value < 1000 Then
                     new_value = 999
                 Else

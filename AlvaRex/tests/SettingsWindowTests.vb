@@ -427,6 +427,11 @@ Public Class SettingsWindowTests
             Next
             Assert.Equal(c.Item3, seen)
         Next
+        ' A ratio typed above 1000 rounds to a multiple of five: 1001 typed at 1000 gives 1000
+        w.ctrLCTPri.Value = 1000D
+        GetType(Control).GetMethod("OnKeyPress", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(w.ctrLCTPri, {New KeyPressEventArgs("1"c)})
+        w.ctrLCTPri.Value = 1001D
+        Assert.Equal(1000D, w.ctrLCTPri.Value)
         Assert.Equal(2, w.ctrILowThreshold_G1.DecimalPlaces)
 
         ' A new number of disturbance records warns once; "None" turns the record settings off
