@@ -255,7 +255,7 @@ Partial Public Class FrmRlySettings1
                 ctrIp2RstTrip.Visible = True
                 ctrIp2RstThml.Visible = True
                 'adjust box height
-                GroupBox24.Height = ctrIp1RstThml.Location.Y + 40
+                GroupBox24.Height = ctrIp2RstThml.Location.Y + 40
             Case 4 'Block 
                 ctrIp2_invisible_all()
                 ctrIp2BlkILow.Visible = True
@@ -414,7 +414,7 @@ Partial Public Class FrmRlySettings1
     Private Sub ctrIp4_invisible_all() 'Hides all invisible default
         Label324.Visible = False
         ctrIp4AuxTimer.Visible = False
-        Label320.Visible = False
+        Label326.Visible = False
         Label323.Visible = False
         ctrIp4TCSDly.Visible = False
         Label325.Visible = False
