@@ -460,6 +460,8 @@ ReadError:
             ctrLED2_Input4.Enabled = True
             ctrLED2_Aux1.Enabled = True
             ctrLED2_Aux2.Enabled = True
+            ctrLED2_Aux3.Enabled = True
+            ctrLED2_Aux4.Enabled = True
             ctrLED2_ThmlOLAlrm.Enabled = True
             ctrLED2_ThmlOLTrip.Enabled = True
             ctrLED2_CBFail.Enabled = True

@@ -410,6 +410,9 @@ Public Class SettingsWindowTests
         Assert.False(w.ctrILowThreshold_G1.Enabled)
         w.ctrILowYes_G1.Checked = True
         Assert.True(w.ctrILowThreshold_G1.Enabled)
+        w.ctrLED2Yes.Checked = False
+        w.ctrLED2Yes.Checked = True
+        Assert.True(w.ctrLED2_Aux3.Enabled And w.ctrLED2_Aux4.Enabled)
         w.ctrIp1Func.SelectedIndex = 1
         Assert.True(Shown(w.ctrIp1AuxTimer) And Not Shown(w.ctrIp1BlkILow))
         w.ctrIp1Func.SelectedIndex = 4
