@@ -306,6 +306,7 @@ Partial Class FrmRlySettings1
         '
         'ctrtIdmdDly
         '
+        Me.ctrtIdmdDly.DecimalPlaces = 2
         Me.ctrtIdmdDly.Increment = New Decimal(New Integer() {1, 0, 0, 131072})
         Me.ctrtIdmdDly.Location = New System.Drawing.Point(110, 88)
         Me.ctrtIdmdDly.Maximum = New Decimal(New Integer() {900, 0, 0, 0})
