@@ -62,7 +62,7 @@ Public Class PswdOption
         If ctrAllowTrip.Checked = True Then
             ctrAllowTrip.Enabled = True
         Else
-            ctrAllowTrip.Enabled = False
+            ctrAllowTrip.Enabled = CtrEnableUser.Checked
         End If
 
         allow_remote_trip = ctrAllowTrip.Checked
