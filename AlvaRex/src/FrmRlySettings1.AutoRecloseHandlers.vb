@@ -503,7 +503,7 @@ Partial Public Class FrmRlySettings1
     ''' Handles the group 2 write button. Steps run in order: confirm, stop auto update, open the
     ''' port, write with the buttons disabled, re-enable them, then close the port.
     ''' </summary>
-    Private Sub Button1_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnWriteProGrp2Set_pg2.Click
+    Private Sub btnWriteProGrp2Set_pg2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnWriteProGrp2Set_pg2.Click
         ' Nothing is stopped, opened or written unless the confirmation returns Ok.
         If MsgBoxResult.Ok = Confirm_write_setting("Protection Group 2 pg2") Then
             ' Auto update is stopped before the port is opened. It is not restarted in this

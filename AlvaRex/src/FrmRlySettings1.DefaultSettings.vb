@@ -403,7 +403,7 @@ WriteDone:
     ''' disposed, and a disposed form cannot be shown again. So a new one is created when the old
     ''' one is disposed or when none exists.
     ''' </summary>
-    Private Sub Button5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnChgSerial.Click
+    Private Sub BtnChgSerial_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnChgSerial.Click
         If IsNothing(SerialWriterForm) = False Then
             If SerialWriterForm.IsDisposed = False Then
                 ' Restoring WindowState to Normal brings back a minimized window before it is

@@ -618,7 +618,7 @@ ReadError:
 
     End Sub
 
-    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnWriteLEDSet.Click
+    Private Sub btnWriteLEDSet_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnWriteLEDSet.Click
         Dim m As Integer
         If Confirm_write_setting("LED") = MsgBoxResult.Ok Then
             StopAutoUpdate()
