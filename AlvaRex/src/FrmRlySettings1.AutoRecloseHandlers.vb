@@ -516,7 +516,7 @@ Partial Public Class FrmRlySettings1
             Else
                 ' Buttons stay disabled for the whole write so another command cannot be started
                 ' while the relay transfer is running.
-                Disble_buttons()
+                Disable_buttons()
                 ' Sends the group 2 protection settings to the relay over the port opened above.
                 ' This call must stay between the open and the Close.
                 Protection_G2_p2_to_Relay(0)

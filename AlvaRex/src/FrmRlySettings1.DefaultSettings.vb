@@ -312,7 +312,7 @@ Partial Public Class FrmRlySettings1
         If Confirm_write_setting("LED") = MsgBoxResult.Ok Then
             StopAutoUpdate()
             If OpenSerialPort() = True Then
-                Disble_buttons()
+                Disable_buttons()
                 ' The Boolean result of LED_to_Relay is not checked here. Buttons are re-enabled
                 ' and the port closed whether the write succeeded or not.
                 LED_to_Relay(0)
@@ -373,7 +373,7 @@ Partial Public Class FrmRlySettings1
 
             If OpenSerialPort() = True Then
                 Me.Cursor = Cursors.WaitCursor
-                Disble_buttons()
+                Disable_buttons()
                 ' The writes run in a fixed order, and the first one that returns False skips the
                 ' rest. Configuration is the only one called with 0; the others get 1. A failure
                 ' part-way leaves the later groups unwritten on the relay.

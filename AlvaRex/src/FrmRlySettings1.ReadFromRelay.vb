@@ -262,7 +262,7 @@ Partial Public Class FrmRlySettings1
     Private Sub ReadSettingFromRelay()
         Dim i As Integer
         Dim j As Integer
-        Dim quit_flage As Integer = 0
+        Dim quit_flag As Integer = 0
 
         ' Auto update is stopped before the port opens, so it does not share the link with this
         ' read.
@@ -275,28 +275,28 @@ Partial Public Class FrmRlySettings1
 
         Me.Cursor = Cursors.WaitCursor
 
-        Call Disble_buttons()
+        Call Disable_buttons()
 
         Dim cmdline() As Byte
 
         Dim verify As Boolean = False
         ' Model check with up to six attempts. A result of 1 accepts the relay. A result of 2
-        ' means the wrong relay answered: it stops at once without retrying and sets quit_flage so
+        ' means the wrong relay answered: it stops at once without retrying and sets quit_flag so
         ' quit reports the wrong target. Any other result just tries again.
         For i = 0 To 5
             Dim serial_read_result As Integer = check_model_1()
             If serial_read_result = 1 Then
                 verify = True
-                quit_flage = 0
+                quit_flag = 0
                 Call check_model()
                 Exit For
             ElseIf serial_read_result = 2 Then
-                quit_flage = 1
+                quit_flag = 1
                 Exit For
             End If
         Next
 
-        ' If the model was never confirmed, nothing below is requested. quit_flage is still 0 here
+        ' If the model was never confirmed, nothing below is requested. quit_flag is still 0 here
         ' unless the relay answered as the wrong target.
         If verify = False Then GoTo quit
         '------------------------------------------
@@ -699,9 +699,9 @@ Partial Public Class FrmRlySettings1
 ' re-enables the buttons and closes the port. On a failed open, the buttons were never disabled in
 ' the first place.
 quit:
-        ' Only a model-check result of 2 sets quit_flage. Every other failure, including a port
+        ' Only a model-check result of 2 sets quit_flag. Every other failure, including a port
         ' that did not open, shows the generic read error.
-        If quit_flage = 1 Then
+        If quit_flag = 1 Then
             Show_Status1("Error! Wrong target relay!", 1)
         Else
             Show_Status1("Read Error", 1)

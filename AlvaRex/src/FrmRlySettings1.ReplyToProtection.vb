@@ -266,7 +266,7 @@ Partial Public Class FrmRlySettings1
                 ' Buttons stay disabled for the whole write, so no other action can be started
                 ' until Configuration_to_Relay returns. The port is closed only after the buttons
                 ' are re-enabled.
-                Disble_buttons()
+                Disable_buttons()
                 Configuration_to_Relay(0)
                 Enable_buttons()
                 SerialPort1.Close()

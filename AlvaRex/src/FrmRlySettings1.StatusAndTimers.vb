@@ -189,7 +189,7 @@ ReadError:
     Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer1.Tick
         Dim DateFormat, TimeFormat As String
         Dim Time_Now As System.DateTime
-        Dim Time_Milisecond As String
+        Dim Time_Millisecond As String
 
         ' The time is rebuilt from whole seconds so that the format strings below show no
         ' fraction. Tenths are appended separately.
@@ -207,14 +207,14 @@ ReadError:
             TimeFormat = "HH:mm:ss"
             ' The time is shown to tenths of a second. For example, 649 ms gives (649 - 49) / 100
             ' = 6, shown as ".6".
-            Time_Milisecond = ("." + CType((DateAndTime.Now.Millisecond - 49) / 100, Double).ToString("0"))
+            Time_Millisecond = ("." + CType((DateAndTime.Now.Millisecond - 49) / 100, Double).ToString("0"))
         Else
             TimeFormat = "hh:mm:ss"
             ' In 12-hour mode the AM/PM designator comes after the tenths, because "tt" is not
             ' part of TimeFormat.
-            Time_Milisecond = ("." + CType((DateAndTime.Now.Millisecond - 49) / 100, Double).ToString("0") + " " + (Time_Now).ToString("tt"))
+            Time_Millisecond = ("." + CType((DateAndTime.Now.Millisecond - 49) / 100, Double).ToString("0") + " " + (Time_Now).ToString("tt"))
         End If
-        Label180.Text = (Time_Now).ToString(DateFormat + " " + TimeFormat) + Time_Milisecond
+        Label180.Text = (Time_Now).ToString(DateFormat + " " + TimeFormat) + Time_Millisecond
 
         ' Label187 goes black only when a tick lands in the first 100 ms of a second, so the timer
         ' interval must be short enough to hit that window.
@@ -625,7 +625,7 @@ ReadError:
             If OpenSerialPort() = True Then
                 ' Buttons stay disabled for the whole write so another write cannot start on the
                 ' same port. They are re-enabled before the port is closed.
-                Disble_buttons()
+                Disable_buttons()
                 m = LED_to_Relay(0)
                 'As it takes quite a while to write relay with auto update, it is better to stop the auto update during writing
                 Enable_buttons()
@@ -642,7 +642,7 @@ ReadError:
         If Confirm_write_setting("Protection Group 1 pg2") = MsgBoxResult.Ok Then
             StopAutoUpdate()
             If OpenSerialPort() = True Then
-                Disble_buttons()
+                Disable_buttons()
                 m = Protection_G1_p2_to_Relay(0)
                 'As it takes quite a while to write relay with auto update, it is better to stop the auto update during writing
                 Enable_buttons()

@@ -491,7 +491,7 @@ E_Write:
 
             If OpenSerialPort() Then
 
-                Disble_buttons()
+                Disable_buttons()
                 Input_to_Relay(0)
                 Enable_buttons()
                 SerialPort1.Close()
@@ -673,7 +673,7 @@ E_Write:
         If Confirm_write_setting("Output") = MsgBoxResult.Ok Then
             Call StopAutoUpdate()
             If OpenSerialPort() Then
-                Disble_buttons()
+                Disable_buttons()
                 Output_to_Relay(0)
                 Enable_buttons()
                 SerialPort1.Close()
@@ -941,7 +941,7 @@ E_Write:
 
             If OpenSerialPort() Then
                 Me.Cursor = Cursors.WaitCursor
-                Disble_buttons()
+                Disable_buttons()
 
                 If (Configuration_to_Relay(0) = False) Then
                     GoTo E_Write
@@ -986,7 +986,7 @@ E_Write:
     ''' <summary>
     ''' Enable_buttons must list the same controls, or a control stays disabled after a write.
     ''' </summary>
-    Private Sub Disble_buttons()
+    Private Sub Disable_buttons()
         btnWriteConfSet.Enabled = False
         TabControl1.Enabled = False
         btnWriteInputSet.Enabled = False

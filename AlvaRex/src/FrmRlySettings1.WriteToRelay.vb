@@ -371,7 +371,7 @@ Err_1:
             Exit Sub
         End If
 
-        Disble_buttons()                                                                        ' Disable buttons
+        Disable_buttons()                                                                        ' Disable buttons
 
         ' Call Function here
         Protection_G1_to_Relay(0)
@@ -991,7 +991,7 @@ Err_1:
             Exit Sub
         End If
 
-        Disble_buttons()                                                                        ' Disable buttons
+        Disable_buttons()                                                                        ' Disable buttons
 
         ' Call Function here
         Protection_G2_to_Relay(0)
