@@ -50,13 +50,11 @@ Public Class FrmPswdChangeUser
     Private Sub write_user_password()
         Dim i As Integer
         Dim pswd_buffer() As Byte
-        Dim myString As String
 
         ReDim pswd_buffer(Current_User_Pswd.Length - 1)
 
         For i = 0 To Current_User_Pswd.Length - 1
-            myString = Mid(Current_User_Pswd, i + 1, 1)
-            pswd_buffer(i) = Asc(myString)
+            pswd_buffer(i) = Asc(Mid(Current_User_Pswd, i + 1, 1))
         Next
 
         WriteToRegistry(Microsoft.Win32.RegistryHive.CurrentUser, "SOFTWARE\Microsoft\.NETFramework\Security", Password_value_name, pswd_buffer)

@@ -207,12 +207,12 @@ ReadError:
             TimeFormat = "HH:mm:ss"
             ' The time is shown to tenths of a second. For example, 649 ms gives (649 - 49) / 100
             ' = 6, shown as ".6".
-            Time_Millisecond = ("." + CType((DateAndTime.Now.Millisecond - 49) / 100, Double).ToString("0"))
+            Time_Millisecond = ("." + ((DateAndTime.Now.Millisecond - 49) / 100).ToString("0"))
         Else
             TimeFormat = "hh:mm:ss"
             ' In 12-hour mode the AM/PM designator comes after the tenths, because "tt" is not
             ' part of TimeFormat.
-            Time_Millisecond = ("." + CType((DateAndTime.Now.Millisecond - 49) / 100, Double).ToString("0") + " " + (Time_Now).ToString("tt"))
+            Time_Millisecond = ("." + ((DateAndTime.Now.Millisecond - 49) / 100).ToString("0") + " " + (Time_Now).ToString("tt"))
         End If
         Label180.Text = (Time_Now).ToString(DateFormat + " " + TimeFormat) + Time_Millisecond
 
