@@ -56,15 +56,7 @@ Public Class PswdOption
     End Sub
 
     Private Sub ctrAllowTrip_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ctrAllowTrip.CheckedChanged
-        allow_remote_trip = ctrAllowTrip.Checked
-        WriteToRegistry(Microsoft.Win32.RegistryHive.CurrentUser, "SOFTWARE\Microsoft\.NETFramework\Security", "Format", allow_remote_trip)
-
-        If ctrAllowTrip.Checked = True Then
-            ctrAllowTrip.Enabled = True
-        Else
-            ctrAllowTrip.Enabled = CtrEnableUser.Checked
-        End If
-
+        ' Whether the box is usable follows the user password alone (see CtrEnableUser_CheckedChanged).
         allow_remote_trip = ctrAllowTrip.Checked
         WriteToRegistry(Microsoft.Win32.RegistryHive.CurrentUser, "SOFTWARE\Microsoft\.NETFramework\Security", "Format", allow_remote_trip)
     End Sub
