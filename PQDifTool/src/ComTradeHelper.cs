@@ -293,7 +293,7 @@ namespace PQDifTool
         public void LoadDataFile()
         {
             Stream dataStream = new FileStream(mDataFilepath, FileMode.Open, FileAccess.Read);
-            string line;
+            string line = null;
             int rowCount = 1;
             
             string myDateFormat = "dd/MM/yyyy HH:mm:ss.ffffff";
@@ -315,11 +315,35 @@ namespace PQDifTool
                 throw new FormatException("Trigger date/time does not match format " + myDateFormat);
             TriggerPointDateTime = triggerPointTime;
 
+            // A binary data file holds little-endian records: the sample number and time in 4 bytes
+            // each, each analog sample as a signed integer of 2 bytes (4 for BINARY32), then the
+            // digital channels as the bits of 2-byte words, lowest bit first.
+            var encoding = (DataFileEncoding ?? "").Trim().ToUpperInvariant();
+            var binaryReader = encoding == "BINARY" || encoding == "BINARY32" ? new BinaryReader(dataStream) : null;
+
             using (StreamReader reader = new StreamReader(mDataFilepath))
             {
-                while ((line = reader.ReadLine()) != null)
+                while (binaryReader != null ? dataStream.Position < dataStream.Length : (line = reader.ReadLine()) != null)
                 {
-                    var parts = Regex.Split(line, ",");
+                    string[] parts;
+                    if (binaryReader == null)
+                    {
+                        parts = Regex.Split(line, ",");
+                    }
+                    else
+                    {
+                        var fields = new List<long> { binaryReader.ReadUInt32(), binaryReader.ReadUInt32() };
+                        foreach (var a in AnalogChannels)
+                            fields.Add(encoding == "BINARY32" ? binaryReader.ReadInt32() : binaryReader.ReadInt16());
+                        int word = 0;
+                        for (int i = 0; i < DigitalChannels.Count; i++)
+                        {
+                            if (i % 16 == 0)
+                                word = binaryReader.ReadUInt16();
+                            fields.Add((word >> (i % 16)) & 1);
+                        }
+                        parts = fields.Select(f => f.ToString(CultureInfo.InvariantCulture)).ToArray();
+                    }
                     
                     // Create add on row
                     var newrow = mDataTable.NewRow();

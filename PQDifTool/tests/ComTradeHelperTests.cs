@@ -1,4 +1,5 @@
 using System;
+using System.Data;
 using System.Drawing;
 using System.IO;
 using System.Linq;
@@ -80,6 +81,27 @@ namespace PQDifTool.Tests
         public void FirstSampleTimeOutOfFormatThrows()
         {
             Assert.Throws<FormatException>(() => Load(Cfg.Replace("01/02/2024,00:00:00.000000", "02/13/2024,00:00:00.000000")));
+        }
+
+        [Fact]
+        public void BinaryDataFileGivesTheRowsOfItsTextForm()
+        {
+            var text = Load(Cfg).MyDataTable.Rows.Cast<DataRow>().Select(r => r.ItemArray).ToList();
+            // Each record: sample number and time in 4 bytes each, the analog samples in 2 bytes
+            // each, then the digital channels as the bits of a 2-byte word, little-endian.
+            var bytes = new MemoryStream();
+            var writer = new BinaryWriter(bytes);
+            foreach (var r in Dat.Split('\n').Where(l => l != "").Select(l => l.Split(',').Select(int.Parse).ToArray()))
+            {
+                writer.Write(r[0]); writer.Write(r[1]); writer.Write((short)r[2]); writer.Write((short)r[3]); writer.Write((ushort)r[4]);
+            }
+            File.WriteAllText(Path.Combine(dir, "rec.cfg"), Cfg.Replace("ASCII", "BINARY"));
+            File.WriteAllBytes(Path.Combine(dir, "rec.dat"), bytes.ToArray());
+            var h = new ComTradeHelper(Path.Combine(dir, "rec.cfg"));
+            h.LoadCfgFile();
+            h.LoadDataFile();
+
+            Assert.Equal(text, h.MyDataTable.Rows.Cast<DataRow>().Select(r => r.ItemArray).ToList());
         }
 
         [Fact]
