@@ -25,10 +25,13 @@ namespace PQDifTool.Tests
 
         public void Dispose() { Directory.Delete(dir, true); }
 
-        ComTradeHelper Load(string cfg, string dat = Dat)
+        ComTradeHelper Load(string cfg, string dat = Dat, byte[] binaryDat = null)
         {
             File.WriteAllText(Path.Combine(dir, "rec.cfg"), cfg);
-            File.WriteAllText(Path.Combine(dir, "rec.dat"), dat);
+            if (binaryDat != null)
+                File.WriteAllBytes(Path.Combine(dir, "rec.dat"), binaryDat);
+            else
+                File.WriteAllText(Path.Combine(dir, "rec.dat"), dat);
             var helper = new ComTradeHelper(Path.Combine(dir, "rec.cfg"));
             helper.LoadCfgFile();
             helper.LoadDataFile();
@@ -95,11 +98,7 @@ namespace PQDifTool.Tests
             {
                 writer.Write(r[0]); writer.Write(r[1]); writer.Write((short)r[2]); writer.Write((short)r[3]); writer.Write((ushort)r[4]);
             }
-            File.WriteAllText(Path.Combine(dir, "rec.cfg"), Cfg.Replace("ASCII", "BINARY"));
-            File.WriteAllBytes(Path.Combine(dir, "rec.dat"), bytes.ToArray());
-            var h = new ComTradeHelper(Path.Combine(dir, "rec.cfg"));
-            h.LoadCfgFile();
-            h.LoadDataFile();
+            var h = Load(Cfg.Replace("ASCII", "BINARY"), binaryDat: bytes.ToArray());
 
             Assert.Equal(text, h.MyDataTable.Rows.Cast<DataRow>().Select(r => r.ItemArray).ToList());
         }
